@@ -1,0 +1,54 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PictureBoxCurve As System.Windows.Forms.PictureBox
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents 檔案FToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ListBoxFilenames As System.Windows.Forms.ListBox
+    Friend WithEvents 儲存曲線SToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 離開QToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ButtonPrev As System.Windows.Forms.Button
+    Friend WithEvents ButtonNext As System.Windows.Forms.Button
+    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents 檢視VToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 設定SToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 語言LToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 說明ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 顯示CH1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 顯示CH3ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 顯示CH2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 顯示CH4ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 列印文件PToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxMeter As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBoxPage As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxPageTotal As System.Windows.Forms.TextBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents 曲線顏色線條樣式ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 曲線背景顏色設定ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 曲線顯示刻度設定ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 繁體中文ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 简体中文ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EnglishToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 關於ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ColorDialog1 As System.Windows.Forms.ColorDialog
+    Friend WithEvents 匯出CSVToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents ButtonExport As System.Windows.Forms.Button
+    Friend WithEvents TabControl2 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog
+    Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents PrintPreviewDialog1 As System.Windows.Forms.PrintPreviewDialog
+    Friend WithEvents ButtonTop As System.Windows.Forms.Button
+    Friend WithEvents ButtonEnd As System.Windows.Forms.Button
+    Friend WithEvents PictureBoxCover As System.Windows.Forms.PictureBox
+    Friend WithEvents 曲線標題ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 鼠標追蹤設定ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

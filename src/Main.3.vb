@@ -1,0 +1,212 @@
+Partial Public Class Main
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Set once files come in through the open dialog, and gates the reload on tab switch. The
+    ''' shown code never resets it.
+    ''' </summary>
+    Private ReadFileFlag As Boolean
+
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents TextBoxTitle As System.Windows.Forms.TextBox
+    Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents LabelFilecount As System.Windows.Forms.Label
+
+    Private Sub ButtonListCLR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' Every clearing step runs even if an earlier one fails.
+        On Error Resume Next
+        ListBoxFilenames.Items.Clear()
+        ListBox1.Items.Clear()
+        LabelFilecount.Text = "0"
+        TXTinitail()
+        DT.Rows.Clear()
+        DataGridView1.Rows.Clear()
+
+        ' Clearing the saved chart title keeps it from being redrawn on the next reload.
+        My.Settings.曲線標題 = ""
+        DrawInitail()
+        GridDrawing()
+
+        ToolStripStatusLabel1.Text = "目前無曲線資料"
+
+    End Sub
+
+    Private Sub TabControl2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl2.SelectedIndexChanged
+
+        ' Reloads only when returning to the first tab after files were read.
+        If TabControl2.SelectedIndex = 0 And ReadFileFlag = True Then
+            ' From here on, a failing step is skipped and the rest still run.
+            On Error Resume Next
+            If Me.ListBoxFilenames.Items.Count > 0 Then
+                ReadFileFlag = True
+
+                DT.Rows.Clear()
+                ReadCSV(0)
+                DrawTrace()
+                Dim writeTitlefont As New Font("Arial", 14)
+                ' The title is drawn after the trace. Its x position scales with DataNumber: 1000
+                ' points gives x = 400.
+                Drawed.DrawString(My.Settings.曲線標題, writeTitlefont, Brushes.Black, DataNumber * 0.4, Drawed.Grid_Y_Stop + Drawed.Margin_Top * 0.7)
+                My.Settings.檔名標題 = ""
+                For i = 0 To ListBox1.Items.Count - 1
+                    My.Settings.檔名標題 = My.Settings.檔名標題 & ListBox1.Items.Item(i) & vbCrLf
+                Next
+
+                ' Drops only the last character, the line feed of the final vbCrLf.
+                My.Settings.檔名標題 = My.Settings.檔名標題.Remove(My.Settings.檔名標題.Length - 1, 1)
+            Else
+                TXTinitail()
+                DT.Rows.Clear()
+                DataGridView1.Rows.Clear()
+                DrawInitail()
+                GridDrawing()
+            End If
+
+            Me.Refresh()
+        End If
+    End Sub
+
+    Private Sub 連結檔案ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim openDialog As New multiopen()
+        openDialog.ListBoxFilenames.Items.AddRange(ListBoxFilenames.Items)
+
+        If (openDialog.ShowDialog() = Windows.Forms.DialogResult.OK) Then
+            ReadFileFlag = True
+
+            ListBoxFilenames.Items.AddRange(openDialog.ListBoxFilenames.Items)
+            On Error Resume Next
+            If Me.ListBoxFilenames.Items.Count > 0 Then
+                ReadFileFlag = True
+
+                DT.Rows.Clear()
+
+
+                ReadCSV(0)
+                DrawTrace()
+            Else
+                TXTinitail()
+                DT.Rows.Clear()
+                DataGridView1.Rows.Clear()
+                DrawInitail()
+                GridDrawing()
+            End If
+            openDialog.Close()
+            Me.Refresh()
+        End If
+    End Sub
+
+    Private Sub 曲線標題ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 曲線標題ToolStripMenuItem.Click
+        Dim titleDialog As New TitleInput()
+        If (titleDialog.ShowDialog = Windows.Forms.DialogResult.OK) Then
+            TextBoxTitle.Text = titleDialog.TextBoxTitle.Text
+            ' The title is stored before redrawing, because the drawing reads it from My.Settings.
+            My.Settings.曲線標題 = TextBoxTitle.Text
+
+            ReadCSV(0)
+            DrawTrace()
+            Dim writeTitlefont As New Font("Arial", 14)
+            Drawed.DrawString(My.Settings.曲線標題, writeTitlefont, Brushes.Black, DataNumber * 0.4, Drawed.Grid_Y_Stop + Drawed.Margin_Top * 0.7)
+
+            Me.Refresh()
+            titleDialog.Close()
+
+        End If
+    End Sub
+
+
+    Private Sub 量測抬頭及單位設定ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim titleDialog As New CustumizeTitle()
+        If (titleDialog.ShowDialog = Windows.Forms.DialogResult.OK) Then
+            ' Labels and menu texts are refreshed from My.Settings after the dialog closes with
+            ' OK.
+            LabeltitleCH1.Text = My.Settings.CH1Title
+            LabeltitleCH2.Text = My.Settings.CH2Title
+            LabeltitleCH3.Text = My.Settings.CH3Title
+            LabeltitleCH4.Text = My.Settings.CH4Title
+            LabelTitleCH5.Text = My.Settings.CH5Title
+            LabelTitleCH6.Text = My.Settings.CH6Title
+            LabelUnitCH1.Text = My.Settings.CH1Unit
+            LabelUnitCH2.Text = My.Settings.CH2Unit
+            LabelUnitCH3.Text = My.Settings.CH3Unit
+            LabelUnitCH4.Text = My.Settings.CH4Unit
+            LabelUnitCH5.Text = My.Settings.CH5Unit
+            LabelUnitCH6.Text = My.Settings.CH6Unit
+            '曲線切換功能
+            顯示CH1ToolStripMenuItem.Text = "顯示" & My.Settings.CH1Title
+            顯示CH2ToolStripMenuItem.Text = "顯示" & My.Settings.CH2Title
+            顯示CH3ToolStripMenuItem.Text = "顯示" & My.Settings.CH3Title
+            顯示CH4ToolStripMenuItem.Text = "顯示" & My.Settings.CH4Title
+            顯示CH5ToolStripMenuItem.Text = "顯示" & My.Settings.CH5Title
+            顯示CH6ToolStripMenuItem.Text = "顯示" & My.Settings.CH6Title
+            ' Columns are rebuilt as date, time, then CH1 to CH6. DataTable column names must be
+            ' unique, so two equal titles make Add throw. An empty title gets a default column
+            ' name.
+            DT.Columns.Clear()
+            DT.Columns.Add("日期")
+            DT.Columns.Add("時間")
+            DT.Columns.Add(LabeltitleCH1.Text)
+            DT.Columns.Add(LabeltitleCH2.Text)
+            DT.Columns.Add(LabeltitleCH3.Text)
+            DT.Columns.Add(LabeltitleCH4.Text)
+            DT.Columns.Add(LabelTitleCH5.Text)
+            DT.Columns.Add(LabelTitleCH6.Text)
+            titleDialog.Close()
+        End If
+    End Sub
+    Private Sub btnDEL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' Nothing happens when nothing is selected (-1).
+        If (ListBox1.SelectedIndex >= 0) Then
+            ' ListBoxFilenames is removed first because removing from ListBox1 changes
+            ' SelectedIndex. Both lists share indices, so each edit must touch both.
+            ListBoxFilenames.Items.RemoveAt(ListBox1.SelectedIndex)
+            ListBox1.Items.RemoveAt(ListBox1.SelectedIndex)
+            LabelFilecount.Text = ListBoxFilenames.Items.Count.ToString
+        End If
+    End Sub
+
+    Private Sub btnUP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' The top item cannot move up.
+        If (ListBox1.SelectedIndex > 0) Then
+            Dim i As Integer
+            i = ListBox1.SelectedIndex - 1
+            ListBox1.Items.Insert(i, ListBox1.SelectedItem)
+            ' After the Insert above, the selection shifts down one, so SelectedIndex - 1 is the
+            ' moved file's old position. E.g. selected 3: copies go to 2, selection becomes 4, and
+            ' the old entries at 4 are removed.
+            ListBoxFilenames.Items.Insert(i, ListBoxFilenames.Items(ListBox1.SelectedIndex - 1))
+            ListBoxFilenames.Items.RemoveAt(ListBox1.SelectedIndex)
+            ListBox1.Items.RemoveAt(ListBox1.SelectedIndex)
+            ListBox1.SelectedIndex = i
+        End If
+    End Sub
+
+    Private Sub btnDN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' The last item cannot move down.
+        If (ListBox1.SelectedIndex >= 0 And ListBox1.SelectedIndex < (ListBox1.Items.Count - 1)) Then
+            Dim i As Integer
+            ' +2 places the copy after the next item. E.g. selected 1: copy goes in at 3, the
+            ' original at 1 is removed, and the moved item ends at 2 (i - 1).
+            i = ListBox1.SelectedIndex + 2
+            ListBox1.Items.Insert(i, ListBox1.SelectedItem)
+            ListBoxFilenames.Items.Insert(i, ListBoxFilenames.Items(ListBox1.SelectedIndex))
+            ListBoxFilenames.Items.RemoveAt(ListBox1.SelectedIndex)
+            ListBox1.Items.RemoveAt(ListBox1.SelectedIndex)
+            ListBox1.SelectedIndex = i - 1
+        End If
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        ' Finally makes sure the base form is disposed even if disposing the components throws.
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+End Class

@@ -1,0 +1,486 @@
+Partial Public Class Main
+    Inherits System.Windows.Forms.Form
+
+    Public Drawed As a
+    Private DrawCover As a
+
+    Private DT As DataTable
+    Private DataNumber As Integer
+    Private HTdata() As DataValueSet
+    Private TimeOffset As String
+
+    Private SBdate As String
+    Private SBtime As String
+
+
+    ' ------- 繪圖格線起始點 ----------
+    Private sPoint As Integer
+    Private DrawFresh As Boolean
+
+    Friend WithEvents LabelUnitCH4 As System.Windows.Forms.Label
+    Friend WithEvents LabeltitleCH4 As System.Windows.Forms.Label
+    Friend WithEvents LabelUnitCH3 As System.Windows.Forms.Label
+    Friend WithEvents LabeltitleCH3 As System.Windows.Forms.Label
+    Friend WithEvents LabeltitleCH2 As System.Windows.Forms.Label
+    Friend WithEvents LabelUnitCH2 As System.Windows.Forms.Label
+    Friend WithEvents LabeltitleCH1 As System.Windows.Forms.Label
+    Friend WithEvents LabelUnitCH1 As System.Windows.Forms.Label
+    Friend WithEvents LabelCH4Value As System.Windows.Forms.Label
+    Friend WithEvents LabelCH2Value As System.Windows.Forms.Label
+    Friend WithEvents LabelCH3Value As System.Windows.Forms.Label
+    Friend WithEvents LabelCH1Value As System.Windows.Forms.Label
+    Friend WithEvents LabelCH5Value As System.Windows.Forms.Label
+    Friend WithEvents LabelCH6Value As System.Windows.Forms.Label
+    Friend WithEvents LabelTitleCH5 As System.Windows.Forms.Label
+    Friend WithEvents LabelUnitCH5 As System.Windows.Forms.Label
+    Friend WithEvents LabelTitleCH6 As System.Windows.Forms.Label
+    Friend WithEvents LabelUnitCH6 As System.Windows.Forms.Label
+    Friend WithEvents 顯示CH5ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 顯示CH6ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+
+    ''' <summary>
+    ''' Redraws the plot from scratch. It rebuilds Drawed and its grid, then draws each checked
+    ''' channel as line segments between consecutive records, with X from LogTime and Y from the
+    ''' channel value. It also shows or hides that channel's labels.
+    ''' </summary>
+    Private Sub DrawTrace()
+        Dim bckg As System.Drawing.Brush
+        Dim Trace1 As System.Drawing.Pen
+        Dim Trace2 As System.Drawing.Brush
+        bckg = Brushes.Orange
+        Trace2 = Brushes.DeepSkyBlue
+
+        Trace1 = New Pen(My.Settings.CH1顏色, My.Settings.CH1線條)
+        Dim Trace2New As Pen = New Pen(My.Settings.CH2顏色, My.Settings.CH2線條)
+        Dim Trace3New As Pen = New Pen(My.Settings.CH3顏色, My.Settings.CH3線條)
+        Dim Trace4New As Pen = New Pen(My.Settings.CH4顏色, My.Settings.CH4線條)
+        Dim Trace5New As Pen = New Pen(My.Settings.CH5顏色, My.Settings.CH5線條)
+        Dim Trace6New As Pen = New Pen(My.Settings.CH6顏色, My.Settings.CH6線條)
+
+        Dim datetimex As DateTime
+        Dim datetimey As DateTime
+        Dim x As Integer
+
+        Cursor.Current = Cursors.WaitCursor
+        DrawInitail()
+        GridDrawing()
+        Dim tempData3 As Double
+        Dim tempData4 As Double
+        Dim tempData5 As Double
+        Dim tempData6 As Double
+
+        If 顯示CH1ToolStripMenuItem.Checked = True Then
+            ' Index 8 is the only selection that applies the SBdate and SBtime start. Any other
+            ' index plots from the first record.
+            If ComboBoxMeter.SelectedIndex = 8 Then
+                For i = 0 To DT.Rows.Count - 1
+                    ' DT row i and HTdata(i) share one index, so both must hold the same records
+                    ' in the same order. DateTime.Parse uses the current culture, so the date and
+                    ' time columns must be in a form that culture reads.
+                    datetimey = DateTime.Parse(CStr(DT.Rows(i).Item(0) & " " & DT.Rows(i).Item(1)))
+                    datetimex = DateTime.Parse(SBdate & " " & SBtime)
+                    '-- 新增起始顯示時切入狀況 ---
+                    If DateTime.Compare(datetimey, datetimex) > 0 Then
+                        ' sPoint is a field and is assigned only here. If no row is later than the
+                        ' start, it keeps its value from the previous redraw.
+                        sPoint = i
+                        ' Here m is already past 0, so the first segment runs from X = 0, at the
+                        ' start record's value, to that record's own time. The curve enters from
+                        ' the left edge.
+                        tempData3 = 0
+                        tempData4 = HTdata(i).CH1
+                        Exit For
+                    End If
+
+                Next
+                ' DrawInitail replaces Drawed with a new instance after ReadCSV. Everything drawn
+                ' into the old instance, including the grid from the top of this method, is
+                ' replaced before CH1's curve is drawn.
+                ReadCSV(HTdata(sPoint).LogTime)
+                DrawInitail()
+                GridDrawing()
+
+                For m = sPoint To UBound(HTdata) - 1
+                    ' This writes the fallback time back into the shared HTdata array, so every
+                    ' later channel and every later redraw sees the filled value instead of an
+                    ' empty one.
+                    If HTdata(m).LogTime = Nothing Then HTdata(m).LogTime = CStr(tempData3)
+                    ' The first record has no predecessor, so no segment is drawn for m = 0. That
+                    ' record only seeds the previous-point values.
+                    If m <> 0 Then
+                        Drawed.DrawLine(Trace1, CDbl(tempData3), CDbl(tempData4), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH1))
+                    End If
+                    tempData3 = CDbl(HTdata(m).LogTime)
+                    tempData4 = CDbl(HTdata(m).CH1)
+                Next
+
+            Else
+                For m = 0 To UBound(HTdata) - 1
+                    ' In VB an empty string also compares equal to Nothing, so the curve stops at
+                    ' the first record whose time is empty or missing. Entries already filled by a
+                    ' CH3 to CH6 loop no longer stop it.
+                    If HTdata(m).LogTime = Nothing Then Exit For
+                    If m <> 0 Then
+                        Drawed.DrawLine(Trace1, CDbl(tempData3), CDbl(tempData4), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH1))
+                    End If
+                    tempData3 = CDbl(HTdata(m).LogTime)
+                    tempData4 = CDbl(HTdata(m).CH1)
+                Next
+            End If
+            LabelCH1Value.Visible = True
+            LabeltitleCH1.Visible = True
+            LabelUnitCH1.Visible = True
+            ' The Ymeter index is the channel number minus one.
+            Drawed.Ymeter(0) = True
+        Else
+            LabelCH1Value.Visible = False
+            LabeltitleCH1.Visible = False
+            LabelUnitCH1.Visible = False
+            Drawed.Ymeter(0) = False
+        End If
+
+        If 顯示CH2ToolStripMenuItem.Checked = True Then
+            ' x is reset for each channel, so if no row is later than the start, this channel is
+            ' drawn from record 0.
+            x = 0
+            If ComboBoxMeter.SelectedIndex = 8 Then
+                For i = 0 To DT.Rows.Count - 1
+                    datetimey = DateTime.Parse(CStr(DT.Rows(i).Item(0) & " " & DT.Rows(i).Item(1)))
+                    datetimex = DateTime.Parse(SBdate & " " & SBtime)
+                    If DateTime.Compare(datetimey, datetimex) > 0 Then
+                        x = i
+                        tempData3 = 0
+                        tempData4 = HTdata(i).CH2
+                        Exit For
+                    End If
+                Next
+                For m = x To UBound(HTdata) - 1
+                    If HTdata(m).LogTime = Nothing Then
+                        HTdata(m).LogTime = CStr(tempData3)
+                    End If
+                    If m <> 0 Then
+                        Drawed.DrawLine(Trace2New, CDbl(tempData3), CDbl(tempData4), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH2))
+                    End If
+                    tempData3 = CDbl(HTdata(m).LogTime)
+                    tempData4 = CDbl(HTdata(m).CH2)
+                Next
+            Else
+                For m = 0 To UBound(HTdata) - 1
+                    If HTdata(m).LogTime = Nothing Then
+                        Exit For
+                    End If
+                    If m <> 0 Then
+                        Drawed.DrawLine(Trace2New, CDbl(tempData3), CDbl(tempData4), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH2))
+                    End If
+                    tempData3 = CDbl(HTdata(m).LogTime)
+                    tempData4 = CDbl(HTdata(m).CH2)
+                Next
+            End If
+            LabelCH2Value.Visible = True
+            LabeltitleCH2.Visible = True
+            LabelUnitCH2.Visible = True
+            Drawed.Ymeter(1) = True
+        Else
+            LabelCH2Value.Visible = False
+            LabeltitleCH2.Visible = False
+            LabelUnitCH2.Visible = False
+            Drawed.Ymeter(1) = False
+        End If
+
+        If 顯示CH3ToolStripMenuItem.Checked = True Then
+            x = 0
+            If ComboBoxMeter.SelectedIndex = 8 Then
+                For i = 0 To DT.Rows.Count - 1
+                    datetimey = DateTime.Parse(CStr(DT.Rows(i).Item(0) & " " & DT.Rows(i).Item(1)))
+                    datetimex = DateTime.Parse(SBdate & " " & SBtime)
+                    If DateTime.Compare(datetimey, datetimex) > 0 Then
+                        x = i
+                        tempData3 = 0
+                        tempData4 = HTdata(i).CH3
+                        Exit For
+                    End If
+                Next
+
+                For m = x To UBound(HTdata) - 1
+                    If HTdata(m).LogTime = Nothing Then
+                        HTdata(m).LogTime = CStr(tempData3)
+                    End If
+                    If m <> 0 Then
+                        Drawed.DrawLine(Trace3New, CDbl(tempData3), CDbl(tempData4), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH3))
+                    End If
+                    tempData3 = CDbl(HTdata(m).LogTime)
+                    tempData4 = CDbl(HTdata(m).CH3)
+                Next
+
+            Else
+                For m = 0 To UBound(HTdata) - 1
+                    If HTdata(m).LogTime = Nothing Then
+                        HTdata(m).LogTime = CStr(tempData3)
+                    End If
+                    If m <> 0 Then
+                        Drawed.DrawLine(Trace3New, CDbl(tempData3), CDbl(tempData4), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH3))
+                    End If
+                    tempData3 = CDbl(HTdata(m).LogTime)
+                    tempData4 = CDbl(HTdata(m).CH3)
+                Next
+            End If
+            LabelCH3Value.Visible = True
+            LabeltitleCH3.Visible = True
+            LabelUnitCH3.Visible = True
+            Drawed.Ymeter(2) = True
+        Else
+            LabelCH3Value.Visible = False
+            LabeltitleCH3.Visible = False
+            LabelUnitCH3.Visible = False
+            Drawed.Ymeter(2) = False
+        End If
+
+        If 顯示CH4ToolStripMenuItem.Checked = True Then
+            x = 0
+            If ComboBoxMeter.SelectedIndex = 8 Then
+                For i = 0 To DT.Rows.Count - 1
+                    datetimey = DateTime.Parse(CStr(DT.Rows(i).Item(0) & " " & DT.Rows(i).Item(1)))
+                    datetimex = DateTime.Parse(SBdate & " " & SBtime)
+                    If DateTime.Compare(datetimey, datetimex) > 0 Then
+                        x = i
+                        tempData3 = 0
+                        tempData4 = HTdata(i).CH4
+                        Exit For
+                    End If
+                Next
+                For m = x To UBound(HTdata) - 1
+                    If HTdata(m).LogTime = Nothing Then
+                        HTdata(m).LogTime = CStr(tempData3)
+                    End If
+                    If m <> 0 Then
+                        Drawed.DrawLine(Trace4New, CDbl(tempData3), CDbl(tempData4), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH4))
+                    End If
+                    tempData3 = CDbl(HTdata(m).LogTime)
+                    tempData4 = CDbl(HTdata(m).CH4)
+                Next
+            Else
+                For m = 0 To UBound(HTdata) - 1
+                    If HTdata(m).LogTime = Nothing Then
+                        HTdata(m).LogTime = CStr(tempData3)
+                    End If
+                    If m <> 0 Then
+                        Drawed.DrawLine(Trace4New, CDbl(tempData3), CDbl(tempData4), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH4))
+                    End If
+                    tempData3 = CDbl(HTdata(m).LogTime)
+                    tempData4 = CDbl(HTdata(m).CH4)
+                Next
+            End If
+            LabelCH4Value.Visible = True
+            LabeltitleCH4.Visible = True
+            LabelUnitCH4.Visible = True
+            Drawed.Ymeter(3) = True
+        Else
+            LabelCH4Value.Visible = False
+            LabeltitleCH4.Visible = False
+            LabelUnitCH4.Visible = False
+            Drawed.Ymeter(3) = False
+        End If
+
+        If 顯示CH5ToolStripMenuItem.Checked = True Then
+
+            x = 0
+            If ComboBoxMeter.SelectedIndex = 8 Then
+                For i = 0 To DT.Rows.Count - 1
+                    datetimey = DateTime.Parse(CStr(DT.Rows(i).Item(0) & " " & DT.Rows(i).Item(1)))
+                    datetimex = DateTime.Parse(SBdate & " " & SBtime)
+                    If DateTime.Compare(datetimey, datetimex) > 0 Then
+                        x = i
+                        ' CH5 and CH6 keep their previous point in tempData5 and tempData6,
+                        ' separate from the pair used by CH1 to CH4.
+                        tempData5 = 0
+                        tempData6 = HTdata(i).CH5
+                        Exit For
+                    End If
+                Next
+                For m = x To UBound(HTdata) - 1
+                    If HTdata(m).LogTime = Nothing Then
+                        HTdata(m).LogTime = CStr(tempData5)
+                    End If
+                    If m <> 0 Then
+                        Drawed.DrawLine(Trace5New, CDbl(tempData5), CDbl(tempData6), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH5))
+                    End If
+                    tempData5 = CDbl(HTdata(m).LogTime)
+                    tempData6 = CDbl(HTdata(m).CH5)
+                Next
+            Else
+                For m = 0 To UBound(HTdata) - 1
+                    If HTdata(m).LogTime = Nothing Then
+                        HTdata(m).LogTime = CStr(tempData5)
+                    End If
+                    If m <> 0 Then
+                        Drawed.DrawLine(Trace5New, CDbl(tempData5), CDbl(tempData6), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH5))
+                    End If
+                    tempData5 = CDbl(HTdata(m).LogTime)
+                    tempData6 = CDbl(HTdata(m).CH5)
+                Next
+            End If
+            LabelCH5Value.Visible = True
+            LabelTitleCH5.Visible = True
+            LabelUnitCH5.Visible = True
+            Drawed.Ymeter(4) = True
+        Else
+            LabelCH5Value.Visible = False
+            LabelTitleCH5.Visible = False
+            LabelUnitCH5.Visible = False
+            Drawed.Ymeter(4) = False
+        End If
+
+        If 顯示CH6ToolStripMenuItem.Checked = True Then
+
+            x = 0
+            If ComboBoxMeter.SelectedIndex = 8 Then
+                For i = 0 To DT.Rows.Count - 1
+                    datetimey = DateTime.Parse(CStr(DT.Rows(i).Item(0) & " " & DT.Rows(i).Item(1)))
+                    datetimex = DateTime.Parse(SBdate & " " & SBtime)
+                    If DateTime.Compare(datetimey, datetimex) > 0 Then
+                        x = i
+                        tempData5 = 0
+                        tempData6 = HTdata(i).CH6
+                        Exit For
+                    End If
+                Next
+                For m = x To UBound(HTdata) - 1
+                    If HTdata(m).LogTime = Nothing Then
+                        HTdata(m).LogTime = CStr(tempData5)
+                    End If
+                    If m <> 0 Then
+                        Drawed.DrawLine(Trace6New, CDbl(tempData5), CDbl(tempData6), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH6))
+                    End If
+                    tempData5 = CDbl(HTdata(m).LogTime)
+                    tempData6 = CDbl(HTdata(m).CH6)
+                Next
+            Else
+                For m = 0 To UBound(HTdata) - 1
+                    If HTdata(m).LogTime = Nothing Then
+                        HTdata(m).LogTime = CStr(tempData5)
+                    End If
+                    If m <> 0 Then
+                        Drawed.DrawLine(Trace6New, CDbl(tempData5), CDbl(tempData6), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH6))
+                    End If
+                    tempData5 = CDbl(HTdata(m).LogTime)
+                    tempData6 = CDbl(HTdata(m).CH6)
+                Next
+            End If
+            LabelCH6Value.Visible = True
+            LabelTitleCH6.Visible = True
+            LabelUnitCH6.Visible = True
+            Drawed.Ymeter(5) = True
+        Else
+            LabelCH6Value.Visible = False
+            LabelTitleCH6.Visible = False
+            LabelUnitCH6.Visible = False
+            Drawed.Ymeter(5) = False
+        End If
+
+
+        ' The Ymeter flags for all six channels are set only in the blocks above. This is the only
+        ' grid pass in the redraw that runs after they all hold this pass's values.
+        GridDrawing()
+        Me.Refresh()
+
+        Cursor.Current = Cursors.Default
+    End Sub
+
+
+    Private Sub DrawInitail()
+        ' Called on every redraw, and each call replaces Drawed. The background colour is taken
+        ' from ColorDialog1.Color.
+        Drawed = New a(PictureBoxCurve.Width, PictureBoxCurve.Height, ColorDialog1.Color)
+        Drawed.GridColor_sub = Color.Gray
+        Drawed.GridColor_Main = Color.Black
+        Drawed.XScaleMode = a.ScaleMode.Datetime
+        Drawed.CH1lo = My.Settings.CH1lo
+        Drawed.CH1hi = My.Settings.CH1hi
+        Drawed.CH2lo = My.Settings.CH2lo
+        Drawed.CH2hi = My.Settings.CH2hi
+        Drawed.CH3lo = My.Settings.CH3lo
+        Drawed.CH3hi = My.Settings.CH3hi
+        Drawed.CH4lo = My.Settings.CH4lo
+        Drawed.CH4hi = My.Settings.CH4hi
+        Drawed.CH5lo = My.Settings.CH5lo
+        Drawed.CH5hi = My.Settings.CH5hi
+        Drawed.CH6lo = My.Settings.CH6lo
+        Drawed.CH6hi = My.Settings.CH6hi
+
+        ' CDate throws if TimeOffset is not a date string the current culture can read.
+        Drawed.LabelTimeOffset = CDate(TimeOffset)
+        DrawFresh = True
+    End Sub
+
+    Private Sub DrawCoverInitail()
+        ' The cover has a transparent background and transparent grid colours, but it uses the
+        ' same start, stop and margin values as GridDrawing. Changing one without the other gives
+        ' the two boxes different geometry.
+        DrawCover = New a(PictureBoxCover.Width, PictureBoxCover.Height, Color.Transparent)
+        With DrawCover
+            .GridColor_sub = Color.Transparent
+            .GridColor_Main = Color.Transparent
+            .isSign = False
+            .YsetUnit = 0.01
+            .Y1setUnit = 0.01
+            .FormatStyle_Y = "0.0"
+            .FormatStyle_Y1 = "0.0"
+
+            .Grid_X_Count_Main = 7
+            .Grid_Y_Count_Main = 10
+            .Grid_X_Start = 0
+            .Grid_X_Stop = DataNumber
+            .Grid_Y_Start = 0
+            .Grid_Y_Stop = 10000
+
+            .Grid_Y1_Start = My.Settings.CH1lo * 100
+            .Grid_Y1_Stop = My.Settings.CH1hi * 100
+
+            .Margin_Left = DataNumber * 0.53
+            .Margin_Right = DataNumber * 0.04
+            .Margin_Top = (.Grid_Y_Stop - .Grid_Y_Start) / 100 * 10
+            .Margin_Bottom = (.Grid_Y_Stop - .Grid_Y_Start) / 100 * 8
+            .DrawGrid()
+        End With
+    End Sub
+
+    Private Sub GridDrawing()
+        With Drawed
+            .YsetUnit = 0.01
+            .Y1setUnit = 0.01
+            .FormatStyle_Y = "0.0"
+            .FormatStyle_Y1 = "0.0"
+
+            .Grid_X_Count_Main = 7
+            .Grid_Y_Count_Main = 10
+            .Grid_X_Start = 0
+            .Grid_X_Stop = DataNumber
+            ' The second Y scale is turned on only when CH3 or CH4 is shown.
+            If 顯示CH3ToolStripMenuItem.Checked Or 顯示CH4ToolStripMenuItem.Checked Then
+                .Y2nd = True
+            Else
+                .Y2nd = False
+            End If
+            .Grid_Y_Start = 0
+            .Grid_Y_Stop = 10000
+
+            ' The CH1 range is multiplied by 100, so a CH1lo of 20.5 and a CH1hi of 80 give a span
+            ' of 2050 to 8000.
+            .Grid_Y1_Start = My.Settings.CH1lo * 100
+            .Grid_Y1_Stop = My.Settings.CH1hi * 100
+
+            ' Margins scale with the data. With DataNumber = 1000, the left margin is 530 and the
+            ' right is 40. With Y running from 0 to 10000, the top is 1000 and the bottom is 800.
+            .Margin_Left = DataNumber * 0.53
+            .Margin_Right = DataNumber * 0.04
+            .Margin_Top = (.Grid_Y_Stop - .Grid_Y_Start) / 100 * 10
+            .Margin_Bottom = (.Grid_Y_Stop - .Grid_Y_Start) / 100 * 8
+            .DrawGrid()
+        End With
+        ' The cover is rebuilt on every grid pass, so DrawTrace recreates it two or three times
+        ' per redraw.
+        DrawCoverInitail()
+    End Sub
+
+
+End Class
