@@ -51,4 +51,33 @@ Partial Class Main
     Friend WithEvents PictureBoxCover As System.Windows.Forms.PictureBox
     Friend WithEvents 曲線標題ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 鼠標追蹤設定ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 開啟檔案OToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 連結檔案ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 量測抬頭及單位設定ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 固定時間間隔ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 動態時間間隔較慢ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ButtonDEL As System.Windows.Forms.Button
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents LabelWait As System.Windows.Forms.Label
+    Friend WithEvents ButtonSave As System.Windows.Forms.Button
+    Friend WithEvents ButtonPrint As System.Windows.Forms.Button
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents btnDN As System.Windows.Forms.Button
+    Friend WithEvents btnUP As System.Windows.Forms.Button
+    Friend WithEvents btnDEL As System.Windows.Forms.Button
+    Friend WithEvents ButtonListCLR As System.Windows.Forms.Button
+    Friend WithEvents btnDir As System.Windows.Forms.Button
+    Friend WithEvents ButtonBrowse As System.Windows.Forms.Button
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents LabelTime As System.Windows.Forms.Label
+    Friend WithEvents LabelDate As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents LabelTitleName As System.Windows.Forms.Label
+    Friend WithEvents LabelTitleValue As System.Windows.Forms.Label
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents ToolStripProgressBar1 As System.Windows.Forms.ToolStripProgressBar
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
 End Class

@@ -177,7 +177,9 @@ Partial Public Class Main
                                     ' throwing.
                                     progressPercent = tmpDataTable.Rows.Count / (86400 * x / EndNumber) * 100
                                     If progressPercent > 100 Then progressPercent = 100
-                                    ToolStripProgressBar1.Value = CInt(progressPercent)
+                                    ' Under Mono each set repaints the status strip, which takes long, so the bar
+                                    ' is set only when its value changes.
+                                    If ToolStripProgressBar1.Value <> CInt(progressPercent) Then ToolStripProgressBar1.Value = CInt(progressPercent)
 
                                 Case Else
                                     ' A line with a single field stops reading every remaining
@@ -244,7 +246,9 @@ Partial Public Class Main
             JumpData = 0
             Dim tmpTimeDev As Integer = 0
             If ComboBoxMeter.SelectedIndex = 8 Then
-                StartNumber = StartNum '單次開始行數
+                ' The window starts at SBdate SBtime, counted as tmpTimeDev counts below, where
+                ' the first row is second 1.
+                StartNumber = DateDiff(DateInterval.Second, CDate(tmpDataTable.Rows(0)(0) & " " & tmpDataTable.Rows(0)(1)), CDate(SBdate & " " & SBtime)) + 1 '單次開始行數
                 EndNumber = StartNum + DataNumber + 1 '單次結束行數
                 PageNumber = 1
             Else
@@ -445,7 +449,7 @@ Partial Public Class Main
 
     End Sub
 
-    Private Sub ButtonDEL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonDEL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDEL.Click
         ListBoxFilenames.Items.Remove(ListBoxFilenames.SelectedItem)
 
 
@@ -465,7 +469,7 @@ Partial Public Class Main
         ComboBoxMeter.SelectedIndex = 0
     End Sub
 
-    Private Sub ButtonBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonBrowse.Click
         OpenFileDialog1.Multiselect = False
         OpenFileDialog1.FileName = Nothing
         OpenFileDialog1.Filter = "txt files (*.csv)|*.csv|All files (*.*)|*.*"
@@ -485,7 +489,7 @@ Partial Public Class Main
             End If
 
             If OpenFileDialog1.SafeFileName <> Nothing Then
-                Dim fileComment() As String = Split(OpenFileDialog1.FileName, "\")
+                Dim fileComment() As String = Split(OpenFileDialog1.FileName, IO.Path.DirectorySeparatorChar)
                 ListBoxFilenames.Items.Add(OpenFileDialog1.FileName)
                 ' The display list shows the parent folder and file name. For example,
                 ' C:\logs\day1\a.csv shows as day1\a.csv.
@@ -499,7 +503,7 @@ Partial Public Class Main
         End If
 
     End Sub
-    Private Sub btnDir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnDir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDir.Click
         Dim fileNames As IEnumerable(Of String)
         Dim fileComment As String()
         If FolderBrowserDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
@@ -509,7 +513,7 @@ Partial Public Class Main
             ' Files are added in the order GetFiles returns them. ReadCSV rejects a set whose
             ' dates go backwards.
             For Each foundFile As String In fileNames
-                fileComment = Split(foundFile, "\")
+                fileComment = Split(foundFile, IO.Path.DirectorySeparatorChar)
                 ListBoxFilenames.Items.Add(foundFile)
                 ListBox1.Items.Add(fileComment(fileComment.Length - 2) + "\" + fileComment(fileComment.Length - 1))
             Next

@@ -14,7 +14,7 @@ Partial Public Class Main
     Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents LabelFilecount As System.Windows.Forms.Label
 
-    Private Sub ButtonListCLR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonListCLR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonListCLR.Click
         ' Every clearing step runs even if an earlier one fails.
         On Error Resume Next
         ListBoxFilenames.Items.Clear()
@@ -68,13 +68,80 @@ Partial Public Class Main
         End If
     End Sub
 
-    Private Sub 連結檔案ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    ''' <summary>
+    ''' Draws page Pagecount of the linked files with the chart title, reading them first when they
+    ''' are not read yet, or the empty grid when no file is linked.
+    ''' </summary>
+    Private Sub 曲線重繪()
+        ' As on the 曲線 tab, a failing step is skipped and the rest still run.
+        On Error Resume Next
+        If ListBoxFilenames.Items.Count > 0 Then
+            If ReadFileFlag Then DT.Rows.Clear()
+            ReadCSV(0)
+            DrawTrace()
+            Dim writeTitlefont As New Font("Arial", 14)
+            Drawed.DrawString(My.Settings.曲線標題, writeTitlefont, Brushes.Black, DataNumber * 0.4, Drawed.Grid_Y_Stop + Drawed.Margin_Top * 0.7)
+        Else
+            DrawInitail()
+            GridDrawing()
+        End If
+        Me.Refresh()
+    End Sub
+
+    Private Sub 開啟檔案OToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 開啟檔案OToolStripMenuItem.Click
+        TabControl2.SelectedTab = TabPage3
+    End Sub
+
+    Private Sub ButtonPage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonTop.Click, ButtonPrev.Click, ButtonNext.Click, ButtonEnd.Click
+        If sender Is ButtonTop Then Pagecount = 1
+        If sender Is ButtonPrev Then Pagecount -= 1
+        If sender Is ButtonNext Then Pagecount += 1
+        If sender Is ButtonEnd Then Pagecount = PageNumber
+        Pagecount = Math.Max(1, Math.Min(Pagecount, PageNumber))
+        TextBoxPage.Text = Pagecount
+        曲線重繪()
+    End Sub
+
+    ''' <summary>
+    ''' The index kept from the last change, so a cancelled 自訂 can go back to it.
+    ''' </summary>
+    Private MeterIndex As Integer
+
+    Private Sub ComboBoxMeter_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxMeter.SelectedIndexChanged
+        If ComboBoxMeter.SelectedIndex = 8 Then
+            ' 自訂 asks for the start and the end, offering those of the shown page.
+            Dim startText As String = InputBox("起始日期時間", "自訂", SBdate & " " & SBtime)
+            Dim endText As String = ""
+            If IsDate(startText) Then endText = InputBox("結束日期時間", "自訂", SEdate & " " & SEtime)
+            If Not IsDate(endText) OrElse CDate(endText) <= CDate(startText) Then
+                RemoveHandler ComboBoxMeter.SelectedIndexChanged, AddressOf ComboBoxMeter_SelectedIndexChanged
+                ComboBoxMeter.SelectedIndex = MeterIndex
+                AddHandler ComboBoxMeter.SelectedIndexChanged, AddressOf ComboBoxMeter_SelectedIndexChanged
+                Exit Sub
+            End If
+            SBdate = CDate(startText).ToShortDateString()
+            SBtime = CDate(startText).ToLongTimeString()
+            MTimeDev = DateDiff(DateInterval.Second, CDate(startText), CDate(endText))
+        End If
+        MeterIndex = ComboBoxMeter.SelectedIndex
+        Pagecount = 1
+        TextBoxPage.Text = Pagecount
+        曲線重繪()
+    End Sub
+
+    Private Sub 顯示CH_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 顯示CH1ToolStripMenuItem.Click, 顯示CH2ToolStripMenuItem.Click, 顯示CH3ToolStripMenuItem.Click, 顯示CH4ToolStripMenuItem.Click, 顯示CH5ToolStripMenuItem.Click, 顯示CH6ToolStripMenuItem.Click
+        曲線重繪()
+    End Sub
+
+    Private Sub 連結檔案ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 連結檔案ToolStripMenuItem1.Click
         Dim openDialog As New multiopen()
         openDialog.ListBoxFilenames.Items.AddRange(ListBoxFilenames.Items)
 
         If (openDialog.ShowDialog() = Windows.Forms.DialogResult.OK) Then
             ReadFileFlag = True
 
+            ' The dialog started with the linked files, so its list replaces them.
+            ListBoxFilenames.Items.Clear()
             ListBoxFilenames.Items.AddRange(openDialog.ListBoxFilenames.Items)
             On Error Resume Next
             If Me.ListBoxFilenames.Items.Count > 0 Then
@@ -116,30 +183,10 @@ Partial Public Class Main
     End Sub
 
 
-    Private Sub 量測抬頭及單位設定ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 量測抬頭及單位設定ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 量測抬頭及單位設定ToolStripMenuItem.Click
         Dim titleDialog As New CustumizeTitle()
         If (titleDialog.ShowDialog = Windows.Forms.DialogResult.OK) Then
-            ' Labels and menu texts are refreshed from My.Settings after the dialog closes with
-            ' OK.
-            LabeltitleCH1.Text = My.Settings.CH1Title
-            LabeltitleCH2.Text = My.Settings.CH2Title
-            LabeltitleCH3.Text = My.Settings.CH3Title
-            LabeltitleCH4.Text = My.Settings.CH4Title
-            LabelTitleCH5.Text = My.Settings.CH5Title
-            LabelTitleCH6.Text = My.Settings.CH6Title
-            LabelUnitCH1.Text = My.Settings.CH1Unit
-            LabelUnitCH2.Text = My.Settings.CH2Unit
-            LabelUnitCH3.Text = My.Settings.CH3Unit
-            LabelUnitCH4.Text = My.Settings.CH4Unit
-            LabelUnitCH5.Text = My.Settings.CH5Unit
-            LabelUnitCH6.Text = My.Settings.CH6Unit
-            '曲線切換功能
-            顯示CH1ToolStripMenuItem.Text = "顯示" & My.Settings.CH1Title
-            顯示CH2ToolStripMenuItem.Text = "顯示" & My.Settings.CH2Title
-            顯示CH3ToolStripMenuItem.Text = "顯示" & My.Settings.CH3Title
-            顯示CH4ToolStripMenuItem.Text = "顯示" & My.Settings.CH4Title
-            顯示CH5ToolStripMenuItem.Text = "顯示" & My.Settings.CH5Title
-            顯示CH6ToolStripMenuItem.Text = "顯示" & My.Settings.CH6Title
+            標題單位顯示()
             ' Columns are rebuilt as date, time, then CH1 to CH6. DataTable column names must be
             ' unique, so two equal titles make Add throw. An empty title gets a default column
             ' name.
@@ -155,7 +202,33 @@ Partial Public Class Main
             titleDialog.Close()
         End If
     End Sub
-    Private Sub btnDEL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    ''' <summary>
+    ''' Shows the channel titles and units from My.Settings on the labels and the 檢視 menu.
+    ''' </summary>
+    Private Sub 標題單位顯示()
+        LabeltitleCH1.Text = My.Settings.CH1Title
+        LabeltitleCH2.Text = My.Settings.CH2Title
+        LabeltitleCH3.Text = My.Settings.CH3Title
+        LabeltitleCH4.Text = My.Settings.CH4Title
+        LabelTitleCH5.Text = My.Settings.CH5Title
+        LabelTitleCH6.Text = My.Settings.CH6Title
+        LabelUnitCH1.Text = My.Settings.CH1Unit
+        LabelUnitCH2.Text = My.Settings.CH2Unit
+        LabelUnitCH3.Text = My.Settings.CH3Unit
+        LabelUnitCH4.Text = My.Settings.CH4Unit
+        LabelUnitCH5.Text = My.Settings.CH5Unit
+        LabelUnitCH6.Text = My.Settings.CH6Unit
+        '曲線切換功能
+        顯示CH1ToolStripMenuItem.Text = "顯示" & My.Settings.CH1Title
+        顯示CH2ToolStripMenuItem.Text = "顯示" & My.Settings.CH2Title
+        顯示CH3ToolStripMenuItem.Text = "顯示" & My.Settings.CH3Title
+        顯示CH4ToolStripMenuItem.Text = "顯示" & My.Settings.CH4Title
+        顯示CH5ToolStripMenuItem.Text = "顯示" & My.Settings.CH5Title
+        顯示CH6ToolStripMenuItem.Text = "顯示" & My.Settings.CH6Title
+    End Sub
+
+    Private Sub btnDEL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDEL.Click
         ' Nothing happens when nothing is selected (-1).
         If (ListBox1.SelectedIndex >= 0) Then
             ' ListBoxFilenames is removed first because removing from ListBox1 changes
@@ -166,7 +239,7 @@ Partial Public Class Main
         End If
     End Sub
 
-    Private Sub btnUP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnUP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUP.Click
         ' The top item cannot move up.
         If (ListBox1.SelectedIndex > 0) Then
             Dim i As Integer
@@ -182,7 +255,7 @@ Partial Public Class Main
         End If
     End Sub
 
-    Private Sub btnDN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnDN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDN.Click
         ' The last item cannot move down.
         If (ListBox1.SelectedIndex >= 0 And ListBox1.SelectedIndex < (ListBox1.Items.Count - 1)) Then
             Dim i As Integer

@@ -1,8 +1,8 @@
 Partial Public Class Main
     Inherits System.Windows.Forms.Form
 
-    Public Drawed As a
-    Private DrawCover As a
+    Public Drawed As DrawGrid
+    Private DrawCover As DrawGrid
 
     Private DT As DataTable
     Private DataNumber As Integer
@@ -11,6 +11,18 @@ Partial Public Class Main
 
     Private SBdate As String
     Private SBtime As String
+    Private SEdate As String
+    Private SEtime As String
+
+    Private MyTitle As String
+    Private ROWcount As Integer
+    Private TimeDev As Integer
+    Private DateDev As Long
+    Private colunmCount As Integer
+    Private MTimeDev As Integer
+    Private PageNumber As Integer
+    Private Pagecount As Integer
+    Private CI As System.Globalization.CultureInfo
 
 
     ' ------- 繪圖格線起始點 ----------
@@ -74,9 +86,8 @@ Partial Public Class Main
             ' index plots from the first record.
             If ComboBoxMeter.SelectedIndex = 8 Then
                 For i = 0 To DT.Rows.Count - 1
-                    ' DT row i and HTdata(i) share one index, so both must hold the same records
-                    ' in the same order. DateTime.Parse uses the current culture, so the date and
-                    ' time columns must be in a form that culture reads.
+                    ' DateTime.Parse uses the current culture, so the date and time columns must
+                    ' be in a form that culture reads.
                     datetimey = DateTime.Parse(CStr(DT.Rows(i).Item(0) & " " & DT.Rows(i).Item(1)))
                     datetimex = DateTime.Parse(SBdate & " " & SBtime)
                     '-- 新增起始顯示時切入狀況 ---
@@ -84,15 +95,14 @@ Partial Public Class Main
                         ' sPoint is a field and is assigned only here. If no row is later than the
                         ' start, it keeps its value from the previous redraw.
                         sPoint = i
-                        ' Here m is already past 0, so the first segment runs from X = 0, at the
-                        ' start record's value, to that record's own time. The curve enters from
-                        ' the left edge.
                         tempData3 = 0
                         tempData4 = HTdata(i).CH1
                         Exit For
                     End If
 
                 Next
+                ' In this mode ReadCSV starts its window at SBdate and SBtime and fills HTdata
+                ' from index 0, so the curves below are drawn from record 0.
                 ' DrawInitail replaces Drawed with a new instance after ReadCSV. Everything drawn
                 ' into the old instance, including the grid from the top of this method, is
                 ' replaced before CH1's curve is drawn.
@@ -100,7 +110,7 @@ Partial Public Class Main
                 DrawInitail()
                 GridDrawing()
 
-                For m = sPoint To UBound(HTdata) - 1
+                For m = 0 To UBound(HTdata) - 1
                     ' This writes the fallback time back into the shared HTdata array, so every
                     ' later channel and every later redraw sees the filled value instead of an
                     ' empty one.
@@ -140,8 +150,6 @@ Partial Public Class Main
         End If
 
         If 顯示CH2ToolStripMenuItem.Checked = True Then
-            ' x is reset for each channel, so if no row is later than the start, this channel is
-            ' drawn from record 0.
             x = 0
             If ComboBoxMeter.SelectedIndex = 8 Then
                 For i = 0 To DT.Rows.Count - 1
@@ -154,7 +162,7 @@ Partial Public Class Main
                         Exit For
                     End If
                 Next
-                For m = x To UBound(HTdata) - 1
+                For m = 0 To UBound(HTdata) - 1
                     If HTdata(m).LogTime = Nothing Then
                         HTdata(m).LogTime = CStr(tempData3)
                     End If
@@ -201,7 +209,7 @@ Partial Public Class Main
                     End If
                 Next
 
-                For m = x To UBound(HTdata) - 1
+                For m = 0 To UBound(HTdata) - 1
                     If HTdata(m).LogTime = Nothing Then
                         HTdata(m).LogTime = CStr(tempData3)
                     End If
@@ -248,7 +256,7 @@ Partial Public Class Main
                         Exit For
                     End If
                 Next
-                For m = x To UBound(HTdata) - 1
+                For m = 0 To UBound(HTdata) - 1
                     If HTdata(m).LogTime = Nothing Then
                         HTdata(m).LogTime = CStr(tempData3)
                     End If
@@ -297,7 +305,7 @@ Partial Public Class Main
                         Exit For
                     End If
                 Next
-                For m = x To UBound(HTdata) - 1
+                For m = 0 To UBound(HTdata) - 1
                     If HTdata(m).LogTime = Nothing Then
                         HTdata(m).LogTime = CStr(tempData5)
                     End If
@@ -344,7 +352,7 @@ Partial Public Class Main
                         Exit For
                     End If
                 Next
-                For m = x To UBound(HTdata) - 1
+                For m = 0 To UBound(HTdata) - 1
                     If HTdata(m).LogTime = Nothing Then
                         HTdata(m).LogTime = CStr(tempData5)
                     End If
@@ -387,13 +395,42 @@ Partial Public Class Main
     End Sub
 
 
+    ''' <summary>
+    ''' Sets up what the code reads before any file is loaded and shows the empty grid.
+    ''' </summary>
+    Private Sub Main_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        DT = New DataTable
+        TimeOffset = CStr(Today)
+        ' DrawGrid's loops step by span / count, so the span must not be 0.
+        DataNumber = 86400
+        標題單位顯示()
+        ' The cover lies over the chart; as its child with a transparent background it lets the
+        ' chart show through.
+        PictureBoxCover.Parent = PictureBoxCurve
+        PictureBoxCover.Location = New Point(0, 0)
+        PictureBoxCover.BackColor = Color.Transparent
+        ' Its index change draws the empty grid.
+        TXTinitail()
+    End Sub
+
+    ''' <summary>
+    ''' Puts the bitmaps of the last redraw into the picture boxes.
+    ''' </summary>
+    Private Sub Main_Paint(ByVal sender As Object, ByVal e As PaintEventArgs) Handles Me.Paint
+        If DrawFresh Then
+            DrawFresh = False
+            PictureBoxCurve.Image = Drawed.Mybmp
+            PictureBoxCover.Image = DrawCover.Mybmp
+        End If
+    End Sub
+
     Private Sub DrawInitail()
         ' Called on every redraw, and each call replaces Drawed. The background colour is taken
         ' from ColorDialog1.Color.
-        Drawed = New a(PictureBoxCurve.Width, PictureBoxCurve.Height, ColorDialog1.Color)
+        Drawed = New DrawGrid(PictureBoxCurve.Width, PictureBoxCurve.Height, ColorDialog1.Color)
         Drawed.GridColor_sub = Color.Gray
         Drawed.GridColor_Main = Color.Black
-        Drawed.XScaleMode = a.ScaleMode.Datetime
+        Drawed.XScaleMode = DrawGrid.ScaleMode.Datetime
         Drawed.CH1lo = My.Settings.CH1lo
         Drawed.CH1hi = My.Settings.CH1hi
         Drawed.CH2lo = My.Settings.CH2lo
@@ -416,7 +453,7 @@ Partial Public Class Main
         ' The cover has a transparent background and transparent grid colours, but it uses the
         ' same start, stop and margin values as GridDrawing. Changing one without the other gives
         ' the two boxes different geometry.
-        DrawCover = New a(PictureBoxCover.Width, PictureBoxCover.Height, Color.Transparent)
+        DrawCover = New DrawGrid(PictureBoxCover.Width, PictureBoxCover.Height, Color.Transparent)
         With DrawCover
             .GridColor_sub = Color.Transparent
             .GridColor_Main = Color.Transparent
