@@ -249,7 +249,7 @@ Partial Public Class Main
                 ' The window starts at SBdate SBtime, counted as tmpTimeDev counts below, where
                 ' the first row is second 1.
                 StartNumber = DateDiff(DateInterval.Second, CDate(tmpDataTable.Rows(0)(0) & " " & tmpDataTable.Rows(0)(1)), CDate(SBdate & " " & SBtime)) + 1 '單次開始行數
-                EndNumber = StartNum + DataNumber + 1 '單次結束行數
+                EndNumber = StartNumber + DataNumber + 1 '單次結束行數
                 PageNumber = 1
             Else
                 ' Pagecount starts at 1, so page 1 begins at second 0.

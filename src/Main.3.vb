@@ -245,12 +245,13 @@ Partial Public Class Main
             Dim i As Integer
             i = ListBox1.SelectedIndex - 1
             ListBox1.Items.Insert(i, ListBox1.SelectedItem)
-            ' After the Insert above, the selection shifts down one, so SelectedIndex - 1 is the
-            ' moved file's old position. E.g. selected 3: copies go to 2, selection becomes 4, and
-            ' the old entries at 4 are removed.
-            ListBoxFilenames.Items.Insert(i, ListBoxFilenames.Items(ListBox1.SelectedIndex - 1))
-            ListBoxFilenames.Items.RemoveAt(ListBox1.SelectedIndex)
-            ListBox1.Items.RemoveAt(ListBox1.SelectedIndex)
+            ' After the Insert above, the moved file's old entries are at i + 2 in both lists, and
+            ' i + 1 in ListBoxFilenames before its own Insert. Mono, unlike .NET, does not shift
+            ' the selection down with the Insert, so the indices do not come from it. E.g.
+            ' selected 3: copies go to 2, and the old entries at 4 are removed.
+            ListBoxFilenames.Items.Insert(i, ListBoxFilenames.Items(i + 1))
+            ListBoxFilenames.Items.RemoveAt(i + 2)
+            ListBox1.Items.RemoveAt(i + 2)
             ListBox1.SelectedIndex = i
         End If
     End Sub

@@ -21,18 +21,19 @@ Friend Module Ui
     End Function
 
     ''' <summary>
-    ''' Writes a logger file in a new folder of its own: a header with four channels, then one
-    ''' record every step seconds from start. CH1 is the hour of day, CH2 to CH4 are fixed.
+    ''' Writes a logger file, in a new folder unless one is given: a header with four channels,
+    ''' then a record every stepSeconds from start. CH1 is the hour of day plus 0.5, CH2 is 10 on
+    ''' the 15th and 20 on the 16th, CH3 and CH4 are fixed.
     ''' </summary>
-    Function WriteLog(name As String, start As Date, count As Integer, Optional stepSeconds As Integer = 60) As String
-        Dim dir As String = Path.Combine(Path.GetTempPath(), "thview-" & Guid.NewGuid().ToString("N"))
+    Function WriteLog(name As String, start As Date, count As Integer, Optional stepSeconds As Integer = 60, Optional dir As String = Nothing) As String
+        If dir Is Nothing Then dir = Path.Combine(Path.GetTempPath(), "thview-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
         Dim file As String = Path.Combine(dir, name)
         Using w As New StreamWriter(file)
             w.WriteLine("Date,Time,TPV,TSV,HPV,HSV")
             For i = 0 To count - 1
                 Dim t As Date = start.AddSeconds(i * stepSeconds)
-                w.WriteLine(t.ToString("yyyy/MM/dd") & "," & t.ToString("HH:mm:ss") & "," & t.Hour & ".5,30.0,50.0,60.0")
+                w.WriteLine(t.ToString("yyyy/MM/dd") & "," & t.ToString("HH:mm:ss") & "," & t.Hour & ".5," & (t.Day - 14) * 10 & ",50.0,60.0")
             Next
         End Using
         Return file
@@ -71,15 +72,11 @@ Friend Module Ui
     End Sub
 
     ''' <summary>
-    ''' Types each text into the next input box and presses OK, or Cancel for Nothing.
+    ''' Types each text into the next input box and presses OK.
     ''' </summary>
     Sub Type(ParamArray texts() As String)
         If texts.Length = 0 Then Exit Sub
         Answer(Sub(d)
-                   If texts(0) Is Nothing Then
-                       Press(d, "Cancel")
-                       Exit Sub
-                   End If
                    Find(Of TextBox)(d, Function(x) True).Text = texts(0)
                    Type(texts.Skip(1).ToArray())
                    Press(d, "OK")
@@ -110,15 +107,45 @@ Friend Module Ui
     End Function
 
     ''' <summary>
-    ''' Links these files through 加入檔案 and shows the 曲線 tab, which reads and draws them.
+    ''' Links these files through 加入檔案 on the 連結檔案 tab.
     ''' </summary>
-    Sub Load(main As THView.Main, ParamArray files() As String)
+    Sub Link(main As THView.Main, ParamArray files() As String)
         main.TabControl2.SelectedTab = main.TabPage3
         For Each f In files
             PickFile(f)
             main.ButtonBrowse.PerformClick()
         Next
+    End Sub
+
+    ''' <summary>
+    ''' Links two days of one-minute records, the 15th and the 16th of January 2024, and shows the
+    ''' 曲線 tab, which reads and draws them.
+    ''' </summary>
+    Function OpenTwoDays() As THView.Main
+        Dim main As THView.Main = OpenMain()
+        Link(main, WriteLog("0115.csv", #2024-01-15#, 1440), WriteLog("0116.csv", #2024-01-16#, 1440))
         main.TabControl2.SelectedIndex = 0
         Application.DoEvents()
-    End Sub
+        Return main
+    End Function
+
+    ''' <summary>
+    ''' The share of the chart's pixels on the curve of value y, scaled as in HTdata, from x0 to
+    ''' x1 seconds, that have this colour.
+    ''' </summary>
+    Function Covered(main As THView.Main, colour As Color, y As Double, x0 As Double, x1 As Double) As Double
+        Dim d As THView.DrawGrid = main.Drawed
+        Dim row As Integer = d.CYtoPix(y)
+        Dim hits, all As Integer
+        For x = d.CXtoPix(x0) To d.CXtoPix(x1)
+            all += 1
+            For r = row - 1 To row + 1
+                If d.Mybmp.GetPixel(x, r).ToArgb() = colour.ToArgb() Then
+                    hits += 1
+                    Exit For
+                End If
+            Next
+        Next
+        Return hits / all
+    End Function
 End Module
