@@ -6,12 +6,12 @@ Public Class CurveSetting
 
     Private Sub CurveSetting_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        LabelCH1.Text = My.Settings.CH3Title
-        LabelCH2.Text = My.Settings.CH4Title
+        LabelCH1.Text = My.Settings.CH1Title
+        LabelCH2.Text = My.Settings.CH2Title
         LabelCH3.Text = My.Settings.CH3Title
         LabelCH4.Text = My.Settings.CH4Title
-        LabelCH5.Text = My.Settings.CH3Title
-        LabelCH6.Text = My.Settings.CH4Title
+        LabelCH5.Text = My.Settings.CH5Title
+        LabelCH6.Text = My.Settings.CH6Title
 
         PictureTPV.BackColor = My.Settings.CH1顏色
         PictureTSV.BackColor = My.Settings.CH2顏色

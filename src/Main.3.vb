@@ -133,6 +133,39 @@ Partial Public Class Main
         曲線重繪()
     End Sub
 
+    Private Sub 曲線顏色線條樣式ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 曲線顏色線條樣式ToolStripMenuItem.Click
+        If New CurveSetting().ShowDialog() = Windows.Forms.DialogResult.OK Then 曲線重繪()
+    End Sub
+
+    Private Sub 曲線背景顏色設定ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 曲線背景顏色設定ToolStripMenuItem.Click
+        If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then 曲線重繪()
+    End Sub
+
+    Private Sub 曲線顯示刻度設定ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 曲線顯示刻度設定ToolStripMenuItem.Click
+        ' Enter in a box confirms through ButtonOK_Click without setting a DialogResult, so the
+        ' chart is redrawn whatever the dialog returns.
+        Call New MeterSet().ShowDialog()
+        曲線重繪()
+    End Sub
+
+    Private Sub 關於ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 關於ToolStripMenuItem.Click
+        Call New About().ShowDialog()
+    End Sub
+
+    Private Sub 離開QToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 離開QToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+
+    Private Sub 語言_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 繁體中文ToolStripMenuItem.Click, 简体中文ToolStripMenuItem.Click, EnglishToolStripMenuItem.Click
+        If sender Is 繁體中文ToolStripMenuItem Then CI = New System.Globalization.CultureInfo("zh-TW")
+        If sender Is 简体中文ToolStripMenuItem Then CI = New System.Globalization.CultureInfo("zh-CN")
+        If sender Is EnglishToolStripMenuItem Then CI = New System.Globalization.CultureInfo("en")
+        語言切換()
+        繁體中文ToolStripMenuItem.Checked = sender Is 繁體中文ToolStripMenuItem
+        简体中文ToolStripMenuItem.Checked = sender Is 简体中文ToolStripMenuItem
+        EnglishToolStripMenuItem.Checked = sender Is EnglishToolStripMenuItem
+    End Sub
+
     Private Sub 連結檔案ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 連結檔案ToolStripMenuItem1.Click
         Dim openDialog As New multiopen()
         openDialog.ListBoxFilenames.Items.AddRange(ListBoxFilenames.Items)
@@ -171,12 +204,7 @@ Partial Public Class Main
             ' The title is stored before redrawing, because the drawing reads it from My.Settings.
             My.Settings.曲線標題 = TextBoxTitle.Text
 
-            ReadCSV(0)
-            DrawTrace()
-            Dim writeTitlefont As New Font("Arial", 14)
-            Drawed.DrawString(My.Settings.曲線標題, writeTitlefont, Brushes.Black, DataNumber * 0.4, Drawed.Grid_Y_Stop + Drawed.Margin_Top * 0.7)
-
-            Me.Refresh()
+            曲線重繪()
             titleDialog.Close()
 
         End If
@@ -199,6 +227,9 @@ Partial Public Class Main
             DT.Columns.Add(LabeltitleCH4.Text)
             DT.Columns.Add(LabelTitleCH5.Text)
             DT.Columns.Add(LabelTitleCH6.Text)
+            ' The rows lost their values with the columns, so the files are read again.
+            ReadFileFlag = True
+            曲線重繪()
             titleDialog.Close()
         End If
     End Sub

@@ -79,8 +79,15 @@ Friend Module Ui
         Answer(Sub(d)
                    Find(Of TextBox)(d, Function(x) True).Text = texts(0)
                    Type(texts.Skip(1).ToArray())
-                   Press(d, "OK")
+                   Call If(d.AcceptButton, Find(Of Button)(d, Function(b) b.Text = "OK")).PerformClick()
                End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Clicks a control that has no button of its own, such as a colour box.
+    ''' </summary>
+    Sub Click(c As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
     Function Find(Of T As Control)(parent As Control, match As Func(Of T, Boolean)) As T
