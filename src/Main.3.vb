@@ -166,6 +166,37 @@ Partial Public Class Main
         EnglishToolStripMenuItem.Checked = sender Is EnglishToolStripMenuItem
     End Sub
 
+    Private Sub 儲存曲線SToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 儲存曲線SToolStripMenuItem.Click, ButtonSave.Click
+        SaveFileDialog1.Filter = "png files (*.png)|*.png"
+        If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            Drawed.Mybmp.Save(SaveFileDialog1.FileName, System.Drawing.Imaging.ImageFormat.Png)
+        End If
+    End Sub
+
+    Private Sub 列印文件PToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 列印文件PToolStripMenuItem.Click, ButtonPrint.Click
+        PrintPreviewDialog1.Document = PreparePrintDocument()
+        PrintPreviewDialog1.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' Writes the header line and every record of the linked files, in list order, to one CSV
+    ''' file.
+    ''' </summary>
+    Private Sub 匯出CSVToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 匯出CSVToolStripMenuItem.Click, ButtonExport.Click
+        If ListBoxFilenames.Items.Count = 0 Then Exit Sub
+        ' Files that are linked but not read yet are read first, as the 曲線 tab reads them.
+        If ReadFileFlag Then 曲線重繪()
+        SaveFileDialog1.Filter = "csv files (*.csv)|*.csv"
+        If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            Using sw As New System.IO.StreamWriter(SaveFileDialog1.FileName)
+                sw.WriteLine(MyTitle)
+                For Each row As DataRow In DT.Rows
+                    sw.WriteLine(String.Join(",", row.ItemArray))
+                Next
+            End Using
+        End If
+    End Sub
+
     Private Sub 連結檔案ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 連結檔案ToolStripMenuItem1.Click
         Dim openDialog As New multiopen()
         openDialog.ListBoxFilenames.Items.AddRange(ListBoxFilenames.Items)
