@@ -197,6 +197,43 @@ Partial Public Class Main
         End If
     End Sub
 
+    ''' <summary>
+    ''' Shows the date and time under the cursor and, for the record at that time, each channel's
+    ''' value in its own unit. Outside the grid, or with nothing loaded, the labels keep their text.
+    ''' </summary>
+    Private Sub PictureBoxCover_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles PictureBoxCover.MouseMove
+        If ListBoxFilenames.Items.Count = 0 OrElse HTdata Is Nothing OrElse UBound(HTdata) < 1 Then Exit Sub
+        Dim sec As Double = DrawCover.PixToCX(e.X)
+        Dim level As Double = DrawCover.PixToCY(e.Y)
+        If sec < DrawCover.Grid_X_Start Or sec > DrawCover.Grid_X_Stop Or level < DrawCover.Grid_Y_Start Or level > DrawCover.Grid_Y_Stop Then Exit Sub
+        Dim n As Integer = 0
+        If 固定時間間隔ToolStripMenuItem.Checked Then
+            ' The index follows from the time and the interval between the first two records.
+            Dim interval As Double = Val(HTdata(1).LogTime) - Val(HTdata(0).LogTime)
+            If interval > 0 Then n = Math.Max(0, Math.Min(Math.Round((sec - Val(HTdata(0).LogTime)) / interval), UBound(HTdata)))
+        Else
+            For m = 1 To UBound(HTdata)
+                If HTdata(m).LogTime <> Nothing AndAlso Math.Abs(Val(HTdata(m).LogTime) - sec) < Math.Abs(Val(HTdata(n).LogTime) - sec) Then n = m
+            Next
+        End If
+        Dim cursorTime As Date = CDate(TimeOffset).AddSeconds(sec)
+        LabelDate.Text = Format(cursorTime, "yyyy/MM/dd")
+        LabelTime.Text = Format(cursorTime, "HH:mm:ss")
+        Dim values() As Double = {HTdata(n).CH1, HTdata(n).CH2, HTdata(n).CH3, HTdata(n).CH4, HTdata(n).CH5, HTdata(n).CH6}
+        Dim lows() As Double = {My.Settings.CH1lo, My.Settings.CH2lo, My.Settings.CH3lo, My.Settings.CH4lo, My.Settings.CH5lo, My.Settings.CH6lo}
+        Dim highs() As Double = {My.Settings.CH1hi, My.Settings.CH2hi, My.Settings.CH3hi, My.Settings.CH4hi, My.Settings.CH5hi, My.Settings.CH6hi}
+        Dim labels() As Label = {LabelCH1Value, LabelCH2Value, LabelCH3Value, LabelCH4Value, LabelCH5Value, LabelCH6Value}
+        For c = 0 To 5
+            ' HTdata holds each value on a 0 to 10000 scale from the channel's low to its high limit.
+            labels(c).Text = Format(values(c) / 10000 * (highs(c) - lows(c)) + lows(c), "0.0")
+        Next
+    End Sub
+
+    Private Sub 鼠標追蹤_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 固定時間間隔ToolStripMenuItem.Click, 動態時間間隔較慢ToolStripMenuItem.Click
+        固定時間間隔ToolStripMenuItem.Checked = sender Is 固定時間間隔ToolStripMenuItem
+        動態時間間隔較慢ToolStripMenuItem.Checked = sender Is 動態時間間隔較慢ToolStripMenuItem
+    End Sub
+
     Private Sub 連結檔案ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 連結檔案ToolStripMenuItem1.Click
         Dim openDialog As New multiopen()
         openDialog.ListBoxFilenames.Items.AddRange(ListBoxFilenames.Items)

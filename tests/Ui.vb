@@ -22,18 +22,19 @@ Friend Module Ui
 
     ''' <summary>
     ''' Writes a logger file, in a new folder unless one is given: a header with four channels,
-    ''' then a record every stepSeconds from start. CH1 is the hour of day plus 0.5, CH2 is 10 on
-    ''' the 15th and 20 on the 16th, CH3 and CH4 are fixed.
+    ''' then a record every stepSeconds from start, each third one jitter seconds later. CH1 is the
+    ''' hour of day plus 0.5, CH2 is 10 on the 15th and 20 on the 16th, CH3 is fixed and CH4 is 60
+    ''' plus the minute.
     ''' </summary>
-    Function WriteLog(name As String, start As Date, count As Integer, Optional stepSeconds As Integer = 60, Optional dir As String = Nothing) As String
+    Function WriteLog(name As String, start As Date, count As Integer, Optional stepSeconds As Integer = 60, Optional dir As String = Nothing, Optional jitter As Integer = 0) As String
         If dir Is Nothing Then dir = Path.Combine(Path.GetTempPath(), "thview-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
         Dim file As String = Path.Combine(dir, name)
         Using w As New StreamWriter(file)
             w.WriteLine("Date,Time,TPV,TSV,HPV,HSV")
             For i = 0 To count - 1
-                Dim t As Date = start.AddSeconds(i * stepSeconds)
-                w.WriteLine(t.ToString("yyyy/MM/dd") & "," & t.ToString("HH:mm:ss") & "," & t.Hour & ".5," & (t.Day - 14) * 10 & ",50.0,60.0")
+                Dim t As Date = start.AddSeconds(i * stepSeconds + (i Mod 3) * jitter)
+                w.WriteLine(t.ToString("yyyy/MM/dd") & "," & t.ToString("HH:mm:ss") & "," & t.Hour & ".5," & (t.Day - 14) * 10 & ",50.0," & 60 + t.Minute)
             Next
         End Using
         Return file
