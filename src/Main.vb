@@ -25,8 +25,6 @@ Partial Public Class Main
     Private CI As System.Globalization.CultureInfo
 
 
-    ' ------- 繪圖格線起始點 ----------
-    Private sPoint As Integer
     Private DrawFresh As Boolean
 
     Friend WithEvents LabelUnitCH4 As System.Windows.Forms.Label
@@ -69,9 +67,6 @@ Partial Public Class Main
         Dim Trace5New As Pen = New Pen(My.Settings.CH5顏色, My.Settings.CH5線條)
         Dim Trace6New As Pen = New Pen(My.Settings.CH6顏色, My.Settings.CH6線條)
 
-        Dim datetimex As DateTime
-        Dim datetimey As DateTime
-        Dim x As Integer
 
         Cursor.Current = Cursors.WaitCursor
         DrawInitail()
@@ -82,34 +77,10 @@ Partial Public Class Main
         Dim tempData6 As Double
 
         If 顯示CH1ToolStripMenuItem.Checked = True Then
-            ' Index 8 is the only selection that applies the SBdate and SBtime start. Any other
-            ' index plots from the first record.
+            ' In mode 8 ReadCSV starts its window at SBdate and SBtime, as it starts a page at
+            ' its first second in the other modes; either way HTdata holds the window's records
+            ' from index 0.
             If ComboBoxMeter.SelectedIndex = 8 Then
-                For i = 0 To DT.Rows.Count - 1
-                    ' DateTime.Parse uses the current culture, so the date and time columns must
-                    ' be in a form that culture reads.
-                    datetimey = DateTime.Parse(CStr(DT.Rows(i).Item(0) & " " & DT.Rows(i).Item(1)))
-                    datetimex = DateTime.Parse(SBdate & " " & SBtime)
-                    '-- 新增起始顯示時切入狀況 ---
-                    If DateTime.Compare(datetimey, datetimex) > 0 Then
-                        ' sPoint is a field and is assigned only here. If no row is later than the
-                        ' start, it keeps its value from the previous redraw.
-                        sPoint = i
-                        tempData3 = 0
-                        tempData4 = HTdata(i).CH1
-                        Exit For
-                    End If
-
-                Next
-                ' In this mode ReadCSV starts its window at SBdate and SBtime and fills HTdata
-                ' from index 0, so the curves below are drawn from record 0.
-                ' DrawInitail replaces Drawed with a new instance after ReadCSV. Everything drawn
-                ' into the old instance, including the grid from the top of this method, is
-                ' replaced before CH1's curve is drawn.
-                ReadCSV(HTdata(sPoint).LogTime)
-                DrawInitail()
-                GridDrawing()
-
                 For m = 0 To UBound(HTdata) - 1
                     ' This writes the fallback time back into the shared HTdata array, so every
                     ' later channel and every later redraw sees the filled value instead of an
@@ -150,18 +121,7 @@ Partial Public Class Main
         End If
 
         If 顯示CH2ToolStripMenuItem.Checked = True Then
-            x = 0
             If ComboBoxMeter.SelectedIndex = 8 Then
-                For i = 0 To DT.Rows.Count - 1
-                    datetimey = DateTime.Parse(CStr(DT.Rows(i).Item(0) & " " & DT.Rows(i).Item(1)))
-                    datetimex = DateTime.Parse(SBdate & " " & SBtime)
-                    If DateTime.Compare(datetimey, datetimex) > 0 Then
-                        x = i
-                        tempData3 = 0
-                        tempData4 = HTdata(i).CH2
-                        Exit For
-                    End If
-                Next
                 For m = 0 To UBound(HTdata) - 1
                     If HTdata(m).LogTime = Nothing Then
                         HTdata(m).LogTime = CStr(tempData3)
@@ -196,19 +156,7 @@ Partial Public Class Main
         End If
 
         If 顯示CH3ToolStripMenuItem.Checked = True Then
-            x = 0
             If ComboBoxMeter.SelectedIndex = 8 Then
-                For i = 0 To DT.Rows.Count - 1
-                    datetimey = DateTime.Parse(CStr(DT.Rows(i).Item(0) & " " & DT.Rows(i).Item(1)))
-                    datetimex = DateTime.Parse(SBdate & " " & SBtime)
-                    If DateTime.Compare(datetimey, datetimex) > 0 Then
-                        x = i
-                        tempData3 = 0
-                        tempData4 = HTdata(i).CH3
-                        Exit For
-                    End If
-                Next
-
                 For m = 0 To UBound(HTdata) - 1
                     If HTdata(m).LogTime = Nothing Then
                         HTdata(m).LogTime = CStr(tempData3)
@@ -244,18 +192,7 @@ Partial Public Class Main
         End If
 
         If 顯示CH4ToolStripMenuItem.Checked = True Then
-            x = 0
             If ComboBoxMeter.SelectedIndex = 8 Then
-                For i = 0 To DT.Rows.Count - 1
-                    datetimey = DateTime.Parse(CStr(DT.Rows(i).Item(0) & " " & DT.Rows(i).Item(1)))
-                    datetimex = DateTime.Parse(SBdate & " " & SBtime)
-                    If DateTime.Compare(datetimey, datetimex) > 0 Then
-                        x = i
-                        tempData3 = 0
-                        tempData4 = HTdata(i).CH4
-                        Exit For
-                    End If
-                Next
                 For m = 0 To UBound(HTdata) - 1
                     If HTdata(m).LogTime = Nothing Then
                         HTdata(m).LogTime = CStr(tempData3)
@@ -291,20 +228,7 @@ Partial Public Class Main
 
         If 顯示CH5ToolStripMenuItem.Checked = True Then
 
-            x = 0
             If ComboBoxMeter.SelectedIndex = 8 Then
-                For i = 0 To DT.Rows.Count - 1
-                    datetimey = DateTime.Parse(CStr(DT.Rows(i).Item(0) & " " & DT.Rows(i).Item(1)))
-                    datetimex = DateTime.Parse(SBdate & " " & SBtime)
-                    If DateTime.Compare(datetimey, datetimex) > 0 Then
-                        x = i
-                        ' CH5 and CH6 keep their previous point in tempData5 and tempData6,
-                        ' separate from the pair used by CH1 to CH4.
-                        tempData5 = 0
-                        tempData6 = HTdata(i).CH5
-                        Exit For
-                    End If
-                Next
                 For m = 0 To UBound(HTdata) - 1
                     If HTdata(m).LogTime = Nothing Then
                         HTdata(m).LogTime = CStr(tempData5)
@@ -340,18 +264,7 @@ Partial Public Class Main
 
         If 顯示CH6ToolStripMenuItem.Checked = True Then
 
-            x = 0
             If ComboBoxMeter.SelectedIndex = 8 Then
-                For i = 0 To DT.Rows.Count - 1
-                    datetimey = DateTime.Parse(CStr(DT.Rows(i).Item(0) & " " & DT.Rows(i).Item(1)))
-                    datetimex = DateTime.Parse(SBdate & " " & SBtime)
-                    If DateTime.Compare(datetimey, datetimex) > 0 Then
-                        x = i
-                        tempData5 = 0
-                        tempData6 = HTdata(i).CH6
-                        Exit For
-                    End If
-                Next
                 For m = 0 To UBound(HTdata) - 1
                     If HTdata(m).LogTime = Nothing Then
                         HTdata(m).LogTime = CStr(tempData5)
