@@ -42,13 +42,7 @@ Partial Public Class Main
             If Me.ListBoxFilenames.Items.Count > 0 Then
                 ReadFileFlag = True
 
-                DT.Rows.Clear()
-                ReadCSV(0)
-                DrawTrace()
-                Dim writeTitlefont As New Font("Arial", 14)
-                ' The title is drawn after the trace. Its x position scales with DataNumber: 1000
-                ' points gives x = 400.
-                Drawed.DrawString(My.Settings.曲線標題, writeTitlefont, Brushes.Black, DataNumber * 0.4, Drawed.Grid_Y_Stop + Drawed.Margin_Top * 0.7)
+                曲線重繪()
                 My.Settings.檔名標題 = ""
                 For i = 0 To ListBox1.Items.Count - 1
                     My.Settings.檔名標題 = My.Settings.檔名標題 & ListBox1.Items.Item(i) & vbCrLf
@@ -80,6 +74,8 @@ Partial Public Class Main
             ReadCSV(0)
             DrawTrace()
             Dim writeTitlefont As New Font("Arial", 14)
+            ' The title is drawn after the trace. Its x position scales with DataNumber: 1000
+            ' points gives x = 400.
             Drawed.DrawString(My.Settings.曲線標題, writeTitlefont, Brushes.Black, DataNumber * 0.4, Drawed.Grid_Y_Stop + Drawed.Margin_Top * 0.7)
         Else
             DrawInitail()
