@@ -84,6 +84,27 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub SavedSettingsComeBackWhole()
+        Dim main = OpenMain()
+        ' The fault shows only when the settings were read with no user.config, as at a first start.
+        Dim local = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData)
+        For Each f In IO.Directory.GetFiles(local, "user.config", IO.SearchOption.AllDirectories).Where(Function(p) p.Contains("THView.Tests"))
+            IO.File.Delete(f)
+        Next
+        THView.My.MySettings.Default.Reload()
+        Answer(Sub(d)
+                   CType(d, THView.CustumizeTitle).TXTtitleCH1.Text = "溫度"
+                   Press(d, "確定")
+               End Sub)
+        main.量測抬頭及單位設定ToolStripMenuItem.PerformClick()
+        THView.My.MySettings.Default.Reload()
+        Assert.Equal("溫度", THView.My.MySettings.Default.CH1Title)
+        Assert.Equal(-40.0, THView.My.MySettings.Default.CH1lo)
+        Assert.Equal(Color.Red.ToArgb(), THView.My.MySettings.Default.CH1顏色.ToArgb())
+        main.Close()
+    End Sub
+
+    <Fact>
     Public Sub AboutShowsTheVersionAndQuitCloses()
         Dim main = OpenMain()
         Dim version As String = Nothing
