@@ -227,9 +227,10 @@ Partial Public Class Main
                     DataNumber = MTimeDev
             End Select
 
-            ' A span of 0 happens when all rows share one timestamp in whole-span mode. Without
-            ' this exit, the \ and Mod below would divide by zero.
-            If DataNumber = 0 Then Exit Sub
+            ' A span of 0 happens in whole-span mode when a file is empty, holds one record, or all
+            ' its rows share one timestamp. The \ and Mod below divide by the span and DrawGrid's
+            ' loops step by it, so it takes one day, as at start.
+            If DataNumber = 0 Then DataNumber = 86400
             ' Pages round up. For example, 10000 s at 3600 s per page gives 2 pages with 2800 s
             ' left over, so 3 pages.
             PageNumber = TimeDev \ DataNumber '總頁數

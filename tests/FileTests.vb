@@ -51,6 +51,24 @@ Public Class FileTests
     End Sub
 
     <Fact>
+    Public Sub AnEmptyFileLeavesTheProgramUsable()
+        Dim main = OpenMain()
+        Dim empty = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".csv")
+        File.WriteAllText(empty, "")
+        Link(main, empty)
+        main.TabControl2.SelectedIndex = 0
+        Application.DoEvents()
+        Assert.Equal("完成，共0筆資料", main.ToolStripStatusLabel1.Text)
+        main.ButtonListCLR.PerformClick()
+        Link(main, WriteLog("0115.csv", #2024-01-15#, 1440))
+        main.TabControl2.SelectedIndex = 0
+        Application.DoEvents()
+        Assert.Equal("完成，共1440筆資料", main.ToolStripStatusLabel1.Text)
+        Assert.True(Covered(main, Color.Red, 2625, 12 * 3600 + 60, 12 * 3600 + 3000) > 0.9)
+        main.Close()
+    End Sub
+
+    <Fact>
     Public Sub FilesOutOfDateOrderAreRefused()
         Dim main = OpenMain()
         Link(main, WriteLog("0116.csv", #2024-01-16#, 3), WriteLog("0115.csv", #2024-01-15#, 3))
