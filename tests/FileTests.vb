@@ -51,6 +51,24 @@ Public Class FileTests
     End Sub
 
     <Fact>
+    Public Sub HiddenLinkItemLinksReadsAndDrawsTheChosenFiles()
+        Dim main = OpenMain()
+        Dim files = {WriteLog("0115.csv", #2024-01-15#, 1440), WriteLog("0116.csv", #2024-01-16#, 1440)}
+        Answer(Sub(d)
+                   For Each f In files
+                       PickFile(f)
+                       Press(d, "加入檔案")
+                   Next
+                   Press(d, "確定")
+               End Sub)
+        main.連結檔案ToolStripMenuItem1.PerformClick()
+        Assert.Equal(files, main.ListBoxFilenames.Items.Cast(Of String))
+        Assert.Equal("完成，共2880筆資料", main.ToolStripStatusLabel1.Text)
+        Assert.True(Covered(main, Color.Red, 2625, 12 * 3600 + 60, 12 * 3600 + 3000) > 0.9)
+        main.Close()
+    End Sub
+
+    <Fact>
     Public Sub AnEmptyFileLeavesTheProgramUsable()
         Dim main = OpenMain()
         Dim empty = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".csv")
