@@ -796,7 +796,7 @@ Public Class DrawGrid
                     For X = Grid_Y_Start To Grid_Y_Stop Step XStep
                         ' Maps the grid position linearly onto this channel's range. With grid 0
                         ' to 10000 and CH1lo 0, CH1hi 50, the tick at X = 5000 reads 25.
-                        S = Format((CH1hi - CH1lo) / (Grid_Y_Stop - Grid_Y_Start) * X + CH1lo, FormatStyle_Y)
+                        S = Format((CH1hi - CH1lo) / (Grid_Y_Stop - Grid_Y_Start) * (X - Grid_Y_Start) + CH1lo, FormatStyle_Y)
                         If FirstLoop = False Then
                             ' The position is captured only at the first (bottom) tick, while
                             ' XMeterLabel_CurrentY is updated on every tick. The vertical rule
@@ -823,7 +823,7 @@ Public Class DrawGrid
                     MySolidBrush.Color = My.Settings.CH2顏色
                     FirstLoop = False
                     For X = Grid_Y_Start To Grid_Y_Stop Step XStep
-                        S = Format((CH2hi - CH2lo) / (Grid_Y_Stop - Grid_Y_Start) * X + CH2lo, FormatStyle_Y1)
+                        S = Format((CH2hi - CH2lo) / (Grid_Y_Stop - Grid_Y_Start) * (X - Grid_Y_Start) + CH2lo, FormatStyle_Y1)
                         If FirstLoop = False Then
                             XMeterLabel = Grid_X_Start - PixToCW(MySize.Width * 1.8)
                             XMeterLabel_RightMost = Grid_X_Start - PixToCW(MySize.Width * 1.9)
@@ -843,7 +843,7 @@ Public Class DrawGrid
                     MySolidBrush.Color = My.Settings.CH3顏色
                     FirstLoop = False
                     For X = Grid_Y_Start To Grid_Y_Stop Step XStep
-                        S = Format((CH3hi - CH3lo) / (Grid_Y_Stop - Grid_Y_Start) * X + CH3lo, FormatStyle_Y1)
+                        S = Format((CH3hi - CH3lo) / (Grid_Y_Stop - Grid_Y_Start) * (X - Grid_Y_Start) + CH3lo, FormatStyle_Y1)
                         If FirstLoop = False Then
                             XMeterLabel = Grid_X_Start - PixToCW(MySize.Width * 2.7)
                             XMeterLabel_RightMost = Grid_X_Start - PixToCW(MySize.Width * 2.8)
@@ -863,7 +863,7 @@ Public Class DrawGrid
                     MySolidBrush.Color = My.Settings.CH4顏色
                     FirstLoop = False
                     For X = Grid_Y_Start To Grid_Y_Stop Step XStep
-                        S = Format((CH4hi - CH4lo) / (Grid_Y_Stop - Grid_Y_Start) * X + CH4lo, FormatStyle_Y1)
+                        S = Format((CH4hi - CH4lo) / (Grid_Y_Stop - Grid_Y_Start) * (X - Grid_Y_Start) + CH4lo, FormatStyle_Y1)
                         If FirstLoop = False Then
                             XMeterLabel = Grid_X_Start - PixToCW(MySize.Width * 3.6)
                             XMeterLabel_RightMost = Grid_X_Start - PixToCW(MySize.Width * 3.7)
@@ -883,7 +883,7 @@ Public Class DrawGrid
                     MySolidBrush.Color = My.Settings.CH5顏色
                     FirstLoop = False
                     For X = Grid_Y_Start To Grid_Y_Stop Step XStep
-                        S = Format((CH5hi - CH5lo) / (Grid_Y_Stop - Grid_Y_Start) * X + CH5lo, FormatStyle_Y1)
+                        S = Format((CH5hi - CH5lo) / (Grid_Y_Stop - Grid_Y_Start) * (X - Grid_Y_Start) + CH5lo, FormatStyle_Y1)
                         If FirstLoop = False Then
                             XMeterLabel = Grid_X_Start - PixToCW(MySize.Width * 4.5)
                             XMeterLabel_RightMost = Grid_X_Start - PixToCW(MySize.Width * 4.6)
@@ -903,7 +903,7 @@ Public Class DrawGrid
                     MySolidBrush.Color = My.Settings.CH6顏色
                     FirstLoop = False
                     For X = Grid_Y_Start To Grid_Y_Stop Step XStep
-                        S = Format((CH6hi - CH6lo) / (Grid_Y_Stop - Grid_Y_Start) * X + CH6lo, FormatStyle_Y1)
+                        S = Format((CH6hi - CH6lo) / (Grid_Y_Stop - Grid_Y_Start) * (X - Grid_Y_Start) + CH6lo, FormatStyle_Y1)
                         If FirstLoop = False Then
                             XMeterLabel = Grid_X_Start - PixToCW(MySize.Width * 5.4)
                             XMeterLabel_RightMost = Grid_X_Start - PixToCW(MySize.Width * 5.5)
@@ -918,7 +918,7 @@ Public Class DrawGrid
                 End If
                 '-----------------------------------------------------------------------------------------------------
 
-                If Format(X - XStep, FormatStyle_Y) < Format(Grid_Y_Stop, FormatStyle_Y) Then
+                If CDbl(Format(X - XStep, FormatStyle_Y)) < CDbl(Format(Grid_Y_Stop, FormatStyle_Y)) Then
                     S = Format(Grid_Y1_Stop, FormatStyle_Y)
                     MySize = TextRenderer.MeasureText(S, MyFont)
                     XMeterLabel = Grid_X_Start - PixToCW(MySize.Width)
@@ -945,6 +945,9 @@ Public Class DrawGrid
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
+        Mypen.Dispose()
+        MySolidBrush.Dispose()
+        MyFont.Dispose()
 
     End Sub
 
@@ -954,7 +957,7 @@ Public Class DrawGrid
     Public Function SecToTimeString(ByVal Sec As Double) As String
         Dim Min As Integer = CLng(Sec) \ 60 '秒數轉成分數
         ' Whole days are dropped. 3725 s gives "01:02:05", and 90000 s gives "01:00:00".
-        Dim S As Integer = CInt(Sec Mod 60)
+        Dim S As Integer = CLng(Sec) Mod 60
         Dim H As Integer = Min \ 60 '60秒 60分 = 小時
         Dim M As Integer = Min Mod 60
         Dim D As Integer = H \ 24  '60秒 60分 = 小時 = 天

@@ -17,9 +17,8 @@ Public Class CustumizeTitle
         TXTCH4Unit.Text = My.Settings.CH4Unit
         TXTCH5Unit.Text = My.Settings.CH5Unit
         TXTCH6Unit.Text = My.Settings.CH6Unit
-        ' Set only after all twelve boxes are filled, because each assignment above raises
-        ' TextChanged; without this flag, duplicate names already saved would get "_1" appended
-        ' before the dialog is shown.
+        ' Set only after all twelve boxes are filled, so names already saved are checked only
+        ' once the user leaves a box.
         Openflag = True
     End Sub
 
@@ -45,17 +44,16 @@ Public Class CustumizeTitle
         Me.Close()
     End Sub
 
-    Private Sub TXTtitleCH1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TXTtitleCH1.TextChanged
-        ' The check runs on every keystroke, so with CH2 named "A", typing "AB" here gives "A_1"
-        ' after the first key and "A_1B" after the second.
-        If Openflag = True Then
+    Private Sub TXTtitleCH1_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TXTtitleCH1.Leave
+        ' The check runs when the box loses focus, not on each key, so with CH2 named "A",
+        ' typing "AB" here keeps "AB".
+        If Openflag = True AndAlso TXTtitleCH1.Text <> "" Then
 
             ' One slot per other channel; only this box is renamed, and the matching box keeps its
             ' name.
             Dim compareValue(4) As Integer
-            ' StrComp without a compare argument follows the Option Compare setting. Two empty
-            ' boxes count as equal, so clearing this box while another is empty turns it into
-            ' "_1".
+            ' StrComp without a compare argument follows the Option Compare setting. An empty box
+            ' is left empty, even when another box is empty too.
             compareValue(0) = StrComp(TXTtitleCH1.Text, TXTtitleCH2.Text)
             compareValue(1) = StrComp(TXTtitleCH1.Text, TXTtitleCH3.Text)
             compareValue(2) = StrComp(TXTtitleCH1.Text, TXTtitleCH4.Text)
@@ -64,10 +62,10 @@ Public Class CustumizeTitle
 
             For i = 0 To 4
                 If compareValue(i) = 0 Then
-                    ' Setting Text raises this handler again, so the new name is rechecked: if
-                    ' "A_1" also matches another channel it becomes "A_1_1", and so on until it is
-                    ' unique.
+                    ' The new name is rechecked: if "A_1" also matches another channel it
+                    ' becomes "A_1_1", and so on until it is unique.
                     TXTtitleCH1.Text = TXTtitleCH1.Text & "_1"
+                    TXTtitleCH1_Leave(sender, e)
                     Exit Sub
                 End If
             Next
@@ -75,8 +73,8 @@ Public Class CustumizeTitle
 
     End Sub
 
-    Private Sub TXTtitleCH2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TXTtitleCH2.TextChanged
-        If Openflag = True Then
+    Private Sub TXTtitleCH2_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TXTtitleCH2.Leave
+        If Openflag = True AndAlso TXTtitleCH2.Text <> "" Then
             Dim compareValue(4) As Integer
             compareValue(0) = StrComp(TXTtitleCH2.Text, TXTtitleCH1.Text)
             compareValue(1) = StrComp(TXTtitleCH2.Text, TXTtitleCH3.Text)
@@ -86,6 +84,7 @@ Public Class CustumizeTitle
             For i = 0 To 4
                 If compareValue(i) = 0 Then
                     TXTtitleCH2.Text = TXTtitleCH2.Text & "_1"
+                    TXTtitleCH2_Leave(sender, e)
                     Exit Sub
                 End If
             Next
@@ -93,8 +92,8 @@ Public Class CustumizeTitle
 
     End Sub
 
-    Private Sub TXTtitleCH3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TXTtitleCH3.TextChanged
-        If Openflag = True Then
+    Private Sub TXTtitleCH3_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TXTtitleCH3.Leave
+        If Openflag = True AndAlso TXTtitleCH3.Text <> "" Then
 
             Dim compareValue(4) As Integer
             compareValue(0) = StrComp(TXTtitleCH3.Text, TXTtitleCH2.Text)
@@ -105,6 +104,7 @@ Public Class CustumizeTitle
             For i = 0 To 4
                 If compareValue(i) = 0 Then
                     TXTtitleCH3.Text = TXTtitleCH3.Text & "_1"
+                    TXTtitleCH3_Leave(sender, e)
                     Exit Sub
                 End If
             Next
@@ -112,8 +112,8 @@ Public Class CustumizeTitle
 
     End Sub
 
-    Private Sub TXTtitleCH4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TXTtitleCH4.TextChanged
-        If Openflag = True Then
+    Private Sub TXTtitleCH4_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TXTtitleCH4.Leave
+        If Openflag = True AndAlso TXTtitleCH4.Text <> "" Then
 
             Dim compareValue(4) As Integer
             compareValue(0) = StrComp(TXTtitleCH4.Text, TXTtitleCH2.Text)
@@ -124,6 +124,7 @@ Public Class CustumizeTitle
             For i = 0 To 4
                 If compareValue(i) = 0 Then
                     TXTtitleCH4.Text = TXTtitleCH4.Text & "_1"
+                    TXTtitleCH4_Leave(sender, e)
                     Exit Sub
                 End If
             Next
@@ -132,8 +133,8 @@ Public Class CustumizeTitle
     End Sub
 
 
-    Private Sub TXTtitleCH5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TXTtitleCH5.TextChanged
-        If Openflag = True Then
+    Private Sub TXTtitleCH5_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TXTtitleCH5.Leave
+        If Openflag = True AndAlso TXTtitleCH5.Text <> "" Then
 
             Dim compareValue(4) As Integer
             compareValue(0) = StrComp(TXTtitleCH5.Text, TXTtitleCH2.Text)
@@ -144,14 +145,15 @@ Public Class CustumizeTitle
             For i = 0 To 4
                 If compareValue(i) = 0 Then
                     TXTtitleCH5.Text = TXTtitleCH5.Text & "_1"
+                    TXTtitleCH5_Leave(sender, e)
                     Exit Sub
                 End If
             Next
         End If
     End Sub
 
-    Private Sub TXTtitleCH6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TXTtitleCH6.TextChanged
-        If Openflag = True Then
+    Private Sub TXTtitleCH6_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TXTtitleCH6.Leave
+        If Openflag = True AndAlso TXTtitleCH6.Text <> "" Then
 
             Dim compareValue(4) As Integer
             compareValue(0) = StrComp(TXTtitleCH6.Text, TXTtitleCH2.Text)
@@ -162,6 +164,7 @@ Public Class CustumizeTitle
             For i = 0 To 4
                 If compareValue(i) = 0 Then
                     TXTtitleCH6.Text = TXTtitleCH6.Text & "_1"
+                    TXTtitleCH6_Leave(sender, e)
                     Exit Sub
                 End If
             Next

@@ -36,8 +36,8 @@ Partial Public Class Main
             ' Both names now refer to the same table, so rows added to tmpDataTable also appear in
             ' DT.
             tmpDataTable = DT
-            ' The flag is cleared first, so page changes reuse DT and skip reloading, even if this
-            ' load stops early.
+            ' The flag is cleared first, so page changes reuse DT and skip reloading. A load that
+            ' fails sets it again, so the next call reads the files again.
             If ReadFileFlag = True Then
                 ReadFileFlag = False
                 LabelWait.Visible = True
@@ -149,6 +149,7 @@ Partial Public Class Main
                                                 ToolStripProgressBar1.Value = 0
                                                 LabelFilecount.Text = 0
                                                 TabControl2.SelectedTab = TabPage3
+                                                sr.Close()
                                                 Exit Sub
                                             End If
                                             TimeDev += DateDiff(DateInterval.Second, CDate(Timehold), CDate(splitData(1))) '時間差異= 時間總和
@@ -182,9 +183,9 @@ Partial Public Class Main
                                     If ToolStripProgressBar1.Value <> CInt(progressPercent) Then ToolStripProgressBar1.Value = CInt(progressPercent)
 
                                 Case Else
-                                    ' A line with a single field stops reading every remaining
-                                    ' file, not just this one.
-                                    Exit Sub
+                                    ' A line with a single field, such as a blank last line, ends
+                                    ' this file; the next file is still read.
+                                    Exit Do
                             End Select
                         Loop
                         sr.Close()
@@ -193,7 +194,8 @@ Partial Public Class Main
                 Catch ex As Exception
 
                     MsgBox("檔案開啟失敗!")
-
+                    If sr IsNot Nothing Then sr.Close()
+                    ReadFileFlag = True
                     Exit Sub
                 End Try
 
@@ -261,7 +263,8 @@ Partial Public Class Main
                 EndNumber = StartNumber + DataNumber + 1 '單次結束行數
             End If
             TextBoxPageTotal.Text = PageNumber
-            Dim TimeDevRec As Integer = TimeDev '目前記錄後半段時間差異 (記@月檢視 後半段時間)
+            ' The loop below counts the first row as second 1, so the last row is at TimeDev + 1.
+            Dim TimeDevRec As Integer = TimeDev + 1 '目前記錄後半段時間差異 (記@月檢視 後半段時間)
             Try
                 For y As Integer = 0 To tmpDataTable.Rows.Count - 1
                     If StartNumber >= tmpTimeDev Then
@@ -320,7 +323,9 @@ Partial Public Class Main
                         ' For example, low 0, high 50 and value 25 give 25 * 100 / 50 * 100 =
                         ' 5000. Val turns non-numeric text into 0.
                         HTdata(JumpData).CH1 = (Val(tmpDataTable.Rows(y)(2)) - CH1low) * 100 / (CH1high - CH1low) * 100
-                        HTdata(JumpData).CH2 = (Val(tmpDataTable.Rows(y)(3)) - CH2low) * 100 / (CH2high - CH2low) * 100
+                        If 顯示CH2ToolStripMenuItem.Checked Then
+                            HTdata(JumpData).CH2 = (Val(tmpDataTable.Rows(y)(3)) - CH2low) * 100 / (CH2high - CH2low) * 100
+                        End If
                         If 顯示CH3ToolStripMenuItem.Checked Then
                             HTdata(JumpData).CH3 = (Val(tmpDataTable.Rows(y)(4)) - CH3low) * 100 / (CH3high - CH3low) * 100
                         End If
@@ -342,8 +347,9 @@ Partial Public Class Main
                         If TimeDevRec = tmpTimeDev Then Exit For
                         JumpData += 1
                         ' This compares the point count with a span in seconds. The two match only
-                        ' when the sampling rate is 1 per second.
-                        If JumpData = DataNumber Then Exit For
+                        ' when the sampling rate is 1 per second, where a span of DataNumber seconds
+                        ' holds DataNumber + 1 points.
+                        If JumpData > DataNumber Then Exit For
                     End If
                 Next
                 DT = tmpDataTable
@@ -451,7 +457,10 @@ Partial Public Class Main
     End Sub
 
     Private Sub ButtonDEL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDEL.Click
+        ' The display list shares the indices, and the rest is read again.
+        If ListBoxFilenames.SelectedIndex >= 0 Then ListBox1.Items.RemoveAt(ListBoxFilenames.SelectedIndex)
         ListBoxFilenames.Items.Remove(ListBoxFilenames.SelectedItem)
+        ReadFileFlag = True
 
 
     End Sub

@@ -48,8 +48,8 @@ Partial Public Class Main
                     My.Settings.檔名標題 = My.Settings.檔名標題 & ListBox1.Items.Item(i) & vbCrLf
                 Next
 
-                ' Drops only the last character, the line feed of the final vbCrLf.
-                My.Settings.檔名標題 = My.Settings.檔名標題.Remove(My.Settings.檔名標題.Length - 1, 1)
+                ' Drops the final vbCrLf.
+                My.Settings.檔名標題 = My.Settings.檔名標題.Remove(My.Settings.檔名標題.Length - 2, 2)
             Else
                 TXTinitail()
                 DT.Rows.Clear()
@@ -272,6 +272,7 @@ Partial Public Class Main
             titleDialog.Close()
 
         End If
+        titleDialog.Dispose()
     End Sub
 
 
@@ -331,6 +332,8 @@ Partial Public Class Main
             ListBoxFilenames.Items.RemoveAt(ListBox1.SelectedIndex)
             ListBox1.Items.RemoveAt(ListBox1.SelectedIndex)
             LabelFilecount.Text = ListBoxFilenames.Items.Count.ToString
+            ' The files left are read again on the 曲線 tab.
+            ReadFileFlag = True
         End If
     End Sub
 

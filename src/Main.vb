@@ -81,11 +81,9 @@ Partial Public Class Main
             ' its first second in the other modes; either way HTdata holds the window's records
             ' from index 0.
             If ComboBoxMeter.SelectedIndex = 8 Then
-                For m = 0 To UBound(HTdata) - 1
-                    ' This writes the fallback time back into the shared HTdata array, so every
-                    ' later channel and every later redraw sees the filled value instead of an
-                    ' empty one.
-                    If HTdata(m).LogTime = Nothing Then HTdata(m).LogTime = CStr(tempData3)
+                For m = 0 To UBound(HTdata)
+                    ' The records after the window's last are empty, and the curve stops there.
+                    If HTdata(m).LogTime = Nothing Then Exit For
                     ' The first record has no predecessor, so no segment is drawn for m = 0. That
                     ' record only seeds the previous-point values.
                     If m <> 0 Then
@@ -96,10 +94,9 @@ Partial Public Class Main
                 Next
 
             Else
-                For m = 0 To UBound(HTdata) - 1
+                For m = 0 To UBound(HTdata)
                     ' In VB an empty string also compares equal to Nothing, so the curve stops at
-                    ' the first record whose time is empty or missing. Entries already filled by a
-                    ' CH3 to CH6 loop no longer stop it.
+                    ' the first record whose time is empty or missing.
                     If HTdata(m).LogTime = Nothing Then Exit For
                     If m <> 0 Then
                         Drawed.DrawLine(Trace1, CDbl(tempData3), CDbl(tempData4), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH1))
@@ -122,9 +119,9 @@ Partial Public Class Main
 
         If 顯示CH2ToolStripMenuItem.Checked = True Then
             If ComboBoxMeter.SelectedIndex = 8 Then
-                For m = 0 To UBound(HTdata) - 1
+                For m = 0 To UBound(HTdata)
                     If HTdata(m).LogTime = Nothing Then
-                        HTdata(m).LogTime = CStr(tempData3)
+                        Exit For
                     End If
                     If m <> 0 Then
                         Drawed.DrawLine(Trace2New, CDbl(tempData3), CDbl(tempData4), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH2))
@@ -133,7 +130,7 @@ Partial Public Class Main
                     tempData4 = CDbl(HTdata(m).CH2)
                 Next
             Else
-                For m = 0 To UBound(HTdata) - 1
+                For m = 0 To UBound(HTdata)
                     If HTdata(m).LogTime = Nothing Then
                         Exit For
                     End If
@@ -157,9 +154,9 @@ Partial Public Class Main
 
         If 顯示CH3ToolStripMenuItem.Checked = True Then
             If ComboBoxMeter.SelectedIndex = 8 Then
-                For m = 0 To UBound(HTdata) - 1
+                For m = 0 To UBound(HTdata)
                     If HTdata(m).LogTime = Nothing Then
-                        HTdata(m).LogTime = CStr(tempData3)
+                        Exit For
                     End If
                     If m <> 0 Then
                         Drawed.DrawLine(Trace3New, CDbl(tempData3), CDbl(tempData4), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH3))
@@ -169,9 +166,9 @@ Partial Public Class Main
                 Next
 
             Else
-                For m = 0 To UBound(HTdata) - 1
+                For m = 0 To UBound(HTdata)
                     If HTdata(m).LogTime = Nothing Then
-                        HTdata(m).LogTime = CStr(tempData3)
+                        Exit For
                     End If
                     If m <> 0 Then
                         Drawed.DrawLine(Trace3New, CDbl(tempData3), CDbl(tempData4), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH3))
@@ -193,9 +190,9 @@ Partial Public Class Main
 
         If 顯示CH4ToolStripMenuItem.Checked = True Then
             If ComboBoxMeter.SelectedIndex = 8 Then
-                For m = 0 To UBound(HTdata) - 1
+                For m = 0 To UBound(HTdata)
                     If HTdata(m).LogTime = Nothing Then
-                        HTdata(m).LogTime = CStr(tempData3)
+                        Exit For
                     End If
                     If m <> 0 Then
                         Drawed.DrawLine(Trace4New, CDbl(tempData3), CDbl(tempData4), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH4))
@@ -204,9 +201,9 @@ Partial Public Class Main
                     tempData4 = CDbl(HTdata(m).CH4)
                 Next
             Else
-                For m = 0 To UBound(HTdata) - 1
+                For m = 0 To UBound(HTdata)
                     If HTdata(m).LogTime = Nothing Then
-                        HTdata(m).LogTime = CStr(tempData3)
+                        Exit For
                     End If
                     If m <> 0 Then
                         Drawed.DrawLine(Trace4New, CDbl(tempData3), CDbl(tempData4), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH4))
@@ -229,9 +226,9 @@ Partial Public Class Main
         If 顯示CH5ToolStripMenuItem.Checked = True Then
 
             If ComboBoxMeter.SelectedIndex = 8 Then
-                For m = 0 To UBound(HTdata) - 1
+                For m = 0 To UBound(HTdata)
                     If HTdata(m).LogTime = Nothing Then
-                        HTdata(m).LogTime = CStr(tempData5)
+                        Exit For
                     End If
                     If m <> 0 Then
                         Drawed.DrawLine(Trace5New, CDbl(tempData5), CDbl(tempData6), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH5))
@@ -240,9 +237,9 @@ Partial Public Class Main
                     tempData6 = CDbl(HTdata(m).CH5)
                 Next
             Else
-                For m = 0 To UBound(HTdata) - 1
+                For m = 0 To UBound(HTdata)
                     If HTdata(m).LogTime = Nothing Then
-                        HTdata(m).LogTime = CStr(tempData5)
+                        Exit For
                     End If
                     If m <> 0 Then
                         Drawed.DrawLine(Trace5New, CDbl(tempData5), CDbl(tempData6), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH5))
@@ -265,9 +262,9 @@ Partial Public Class Main
         If 顯示CH6ToolStripMenuItem.Checked = True Then
 
             If ComboBoxMeter.SelectedIndex = 8 Then
-                For m = 0 To UBound(HTdata) - 1
+                For m = 0 To UBound(HTdata)
                     If HTdata(m).LogTime = Nothing Then
-                        HTdata(m).LogTime = CStr(tempData5)
+                        Exit For
                     End If
                     If m <> 0 Then
                         Drawed.DrawLine(Trace6New, CDbl(tempData5), CDbl(tempData6), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH6))
@@ -276,9 +273,9 @@ Partial Public Class Main
                     tempData6 = CDbl(HTdata(m).CH6)
                 Next
             Else
-                For m = 0 To UBound(HTdata) - 1
+                For m = 0 To UBound(HTdata)
                     If HTdata(m).LogTime = Nothing Then
-                        HTdata(m).LogTime = CStr(tempData5)
+                        Exit For
                     End If
                     If m <> 0 Then
                         Drawed.DrawLine(Trace6New, CDbl(tempData5), CDbl(tempData6), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH6))
@@ -303,6 +300,12 @@ Partial Public Class Main
         ' grid pass in the redraw that runs after they all hold this pass's values.
         GridDrawing()
         Me.Refresh()
+        Trace1.Dispose()
+        Trace2New.Dispose()
+        Trace3New.Dispose()
+        Trace4New.Dispose()
+        Trace5New.Dispose()
+        Trace6New.Dispose()
 
         Cursor.Current = Cursors.Default
     End Sub

@@ -47,6 +47,35 @@ Public Class FileTests
         Assert.Equal("完成，共2880筆資料", main.ToolStripStatusLabel1.Text)
         Assert.Equal("1", main.TextBoxPageTotal.Text)
         Assert.True(Covered(main, Color.Red, 2625, 12 * 3600 + 60, 12 * 3600 + 3000) > 0.9)
+
+        ' A file removed after the read is left out of the next one, in both lists.
+        main.TabControl2.SelectedTab = main.TabPage3
+        main.ListBox1.SelectedIndex = 1
+        main.btnDEL.PerformClick()
+        main.TabControl2.SelectedIndex = 0
+        Application.DoEvents()
+        Assert.Equal("完成，共1440筆資料", main.ToolStripStatusLabel1.Text)
+        main.TabControl2.SelectedTab = main.TabPage3
+        main.ListBoxFilenames.SelectedIndex = 0
+        Click(main.ButtonDEL)
+        Assert.Empty(main.ListBox1.Items)
+        main.TabControl2.SelectedIndex = 0
+        Application.DoEvents()
+        Assert.Equal(0, main.DataGridView1.RowCount)
+
+        ' Files with one channel and a blank last line are each read to the end.
+        Dim dir = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dir)
+        For Each name In {"a.csv", "b.csv"}
+            Dim start = If(name = "a.csv", 0, 300)
+            File.WriteAllText(Path.Combine(dir, name), "Date,Time,TPV" & vbCrLf & String.Concat(Enumerable.Range(0, 5).Select(Function(i) "2024/01/15,00:0" & (start + i * 60) \ 60 & ":00,10" & vbCrLf)) & vbCrLf)
+        Next
+        Link(main, Path.Combine(dir, "a.csv"), Path.Combine(dir, "b.csv"))
+        main.TabControl2.SelectedIndex = 0
+        Application.DoEvents()
+        Assert.Equal("完成，共10筆資料", main.ToolStripStatusLabel1.Text)
+        Assert.False(main.LabelWait.Visible)
+        Assert.True(Covered(main, Color.Red, 2500, 60, 530) > 0.9)
         main.Close()
     End Sub
 
@@ -120,6 +149,8 @@ Public Class FileTests
         main.ButtonTop.PerformClick()
         Assert.Equal("1", main.TextBoxPage.Text)
         Assert.True(Covered(main, Color.FromArgb(255, 128, 0), 1666.7, 3600, 80000) > 0.9)
+        ' CH3 to CH6 stop at the page's last record, as CH1 does; CH4 draws no drop to 0 there.
+        Assert.Equal(0.0, Covered(main, Color.FromArgb(0, 192, 192), 2500, 0, 88000))
         main.ButtonEnd.PerformClick()
         Assert.Equal("2", main.TextBoxPage.Text)
         main.ButtonPrev.PerformClick()
@@ -143,6 +174,7 @@ Public Class FileTests
         Assert.Equal(#2024-01-16 12:00:00#, main.Drawed.LabelTimeOffset)
         Assert.Equal(3600.0, main.Drawed.Grid_X_Stop)
         Assert.True(Covered(main, Color.Red, 2625, 60, 3540) > 0.9)
+        Assert.Equal(0.0, Covered(main, Color.FromArgb(0, 192, 192), 2500, 0, 3700))
         Assert.True(Covered(main, Color.FromArgb(255, 128, 0), 2500, 60, 3540) > 0.9)
         main.Close()
     End Sub

@@ -5,14 +5,22 @@ Public Class SettingsTests
         Dim main = OpenTwoDays()
         Answer(Sub(d)
                    Dim t = CType(d, THView.CustumizeTitle)
+                   Dim leave = Sub(c As Control) GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+                   ' Typed key by key, "TSV2" passes through CH2's "TSV" on the way.
+                   t.TXTtitleCH3.Text = "TSV"
+                   t.TXTtitleCH3.Text &= "2"
+                   leave(t.TXTtitleCH3)
                    t.TXTtitleCH1.Text = "溫度"
+                   leave(t.TXTtitleCH1)
                    t.TXTtitleCH2.Text = "溫度"
+                   leave(t.TXTtitleCH2)
                    t.TXTCH1Unit.Text = "K"
                    Press(d, "確定")
                End Sub)
         main.量測抬頭及單位設定ToolStripMenuItem.PerformClick()
         Assert.Equal("溫度_1", THView.My.MySettings.Default.CH2Title)
         Assert.Equal("溫度_1", main.LabeltitleCH2.Text)
+        Assert.Equal("TSV2", THView.My.MySettings.Default.CH3Title)
         Assert.Equal("K", main.LabelUnitCH1.Text)
         Assert.Equal("顯示溫度", main.顯示CH1ToolStripMenuItem.Text)
         Dim dt = CType(main.DataGridView1.DataSource, DataTable)
@@ -59,17 +67,28 @@ Public Class SettingsTests
     <Fact>
     Public Sub EnterInALimitBoxSetsTheScale()
         Dim main = OpenTwoDays()
-        Answer(Sub(d)
-                   Dim m = CType(d, THView.MeterSet)
-                   m.txtLoCH1.Text = "0"
-                   m.txtHiCH1.Text = "50"
-                   GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(m.txtHiCH1, {New KeyPressEventArgs(ControlChars.Cr)})
-               End Sub)
-        main.曲線顯示刻度設定ToolStripMenuItem.PerformClick()
-        Assert.Equal(0.0, THView.My.MySettings.Default.CH1lo)
-        Assert.Equal(50.0, THView.My.MySettings.Default.CH1hi)
-        Assert.Equal(50.0, main.Drawed.CH1hi)
-        Assert.True(Covered(main, Color.Red, 2500, 12 * 3600 + 60, 12 * 3600 + 3000) > 0.9)
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        ' A culture that writes a comma before the fraction, where Val stops.
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            Answer(Sub(d)
+                       Dim m = CType(d, THView.MeterSet)
+                       m.txtLoCH1.Text = "0.5"
+                       m.txtHiCH1.Text = "50"
+                       GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(m.txtHiCH1, {New KeyPressEventArgs(ControlChars.Cr)})
+                   End Sub)
+            main.曲線顯示刻度設定ToolStripMenuItem.PerformClick()
+            Assert.Equal(0.5, THView.My.MySettings.Default.CH1lo)
+            Assert.Equal(50.0, THView.My.MySettings.Default.CH1hi)
+            Assert.Equal(50.0, main.Drawed.CH1hi)
+            Assert.True(Covered(main, Color.Red, 12 / 49.5 * 10000, 12 * 3600 + 60, 12 * 3600 + 3000) > 0.9)
+            ' Opened again and confirmed as shown, the limits stay.
+            Answer(Sub(d) GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(CType(d, THView.MeterSet).txtHiCH1, {New KeyPressEventArgs(ControlChars.Cr)}))
+            main.曲線顯示刻度設定ToolStripMenuItem.PerformClick()
+            Assert.Equal(0.5, THView.My.MySettings.Default.CH1lo)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
         main.Close()
     End Sub
 
@@ -85,13 +104,9 @@ Public Class SettingsTests
 
     <Fact>
     Public Sub SavedSettingsComeBackWhole()
+        ' The fault shows only when the settings were read with no user.config, as at a first
+        ' start, which is how OpenMain leaves them.
         Dim main = OpenMain()
-        ' The fault shows only when the settings were read with no user.config, as at a first start.
-        Dim local = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData)
-        For Each f In IO.Directory.GetFiles(local, "user.config", IO.SearchOption.AllDirectories).Where(Function(p) p.Contains("THView.Tests"))
-            IO.File.Delete(f)
-        Next
-        THView.My.MySettings.Default.Reload()
         Answer(Sub(d)
                    CType(d, THView.CustumizeTitle).TXTtitleCH1.Text = "溫度"
                    Press(d, "確定")

@@ -10,10 +10,18 @@ Imports System.IO
 Friend Module Ui
 
     ''' <summary>
-    ''' Resets My.Settings, so no run leaks into the next, and shows a new main window.
+    ''' Deletes the saved settings and reads them again, as at a first start, so no run leaks into
+    ''' the next, and shows a new main window.
     ''' </summary>
     Function OpenMain() As THView.Main
-        THView.My.MySettings.Default.Reset()
+        ' Mono's Reset saves the values it holds again, so the file goes instead. Under Mono,
+        ' OpenExeConfiguration does not name the file the settings use, so it is found by folder.
+        Dim local = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData)
+        Directory.CreateDirectory(local)
+        For Each config In Directory.GetFiles(local, "user.config", SearchOption.AllDirectories).Where(Function(p) p.Contains("THView.Tests"))
+            File.Delete(config)
+        Next
+        THView.My.MySettings.Default.Reload()
         Dim f As New THView.Main()
         f.Show()
         Application.DoEvents()
