@@ -79,32 +79,20 @@ Partial Public Class Main
         If 顯示CH1ToolStripMenuItem.Checked = True Then
             ' In mode 8 ReadCSV starts its window at SBdate and SBtime, as it starts a page at
             ' its first second in the other modes; either way HTdata holds the window's records
-            ' from index 0.
-            If ComboBoxMeter.SelectedIndex = 8 Then
-                For m = 0 To UBound(HTdata)
-                    ' The records after the window's last are empty, and the curve stops there.
-                    If HTdata(m).LogTime = Nothing Then Exit For
-                    ' The first record has no predecessor, so no segment is drawn for m = 0. That
-                    ' record only seeds the previous-point values.
-                    If m <> 0 Then
-                        Drawed.DrawLine(Trace1, CDbl(tempData3), CDbl(tempData4), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH1))
-                    End If
-                    tempData3 = CDbl(HTdata(m).LogTime)
-                    tempData4 = CDbl(HTdata(m).CH1)
-                Next
-
-            Else
-                For m = 0 To UBound(HTdata)
-                    ' In VB an empty string also compares equal to Nothing, so the curve stops at
-                    ' the first record whose time is empty or missing.
-                    If HTdata(m).LogTime = Nothing Then Exit For
-                    If m <> 0 Then
-                        Drawed.DrawLine(Trace1, CDbl(tempData3), CDbl(tempData4), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH1))
-                    End If
-                    tempData3 = CDbl(HTdata(m).LogTime)
-                    tempData4 = CDbl(HTdata(m).CH1)
-                Next
-            End If
+            ' from index 0, so every mode draws them alike.
+            For m = 0 To UBound(HTdata)
+                ' In VB an empty string also compares equal to Nothing, so the curve stops at
+                ' the first record whose time is empty or missing: the records after the
+                ' window's last are empty.
+                If HTdata(m).LogTime = Nothing Then Exit For
+                ' The first record has no predecessor, so no segment is drawn for m = 0. That
+                ' record only seeds the previous-point values.
+                If m <> 0 Then
+                    Drawed.DrawLine(Trace1, CDbl(tempData3), CDbl(tempData4), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH1))
+                End If
+                tempData3 = CDbl(HTdata(m).LogTime)
+                tempData4 = CDbl(HTdata(m).CH1)
+            Next
             LabelCH1Value.Visible = True
             LabeltitleCH1.Visible = True
             LabelUnitCH1.Visible = True
@@ -118,29 +106,16 @@ Partial Public Class Main
         End If
 
         If 顯示CH2ToolStripMenuItem.Checked = True Then
-            If ComboBoxMeter.SelectedIndex = 8 Then
-                For m = 0 To UBound(HTdata)
-                    If HTdata(m).LogTime = Nothing Then
-                        Exit For
-                    End If
-                    If m <> 0 Then
-                        Drawed.DrawLine(Trace2New, CDbl(tempData3), CDbl(tempData4), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH2))
-                    End If
-                    tempData3 = CDbl(HTdata(m).LogTime)
-                    tempData4 = CDbl(HTdata(m).CH2)
-                Next
-            Else
-                For m = 0 To UBound(HTdata)
-                    If HTdata(m).LogTime = Nothing Then
-                        Exit For
-                    End If
-                    If m <> 0 Then
-                        Drawed.DrawLine(Trace2New, CDbl(tempData3), CDbl(tempData4), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH2))
-                    End If
-                    tempData3 = CDbl(HTdata(m).LogTime)
-                    tempData4 = CDbl(HTdata(m).CH2)
-                Next
-            End If
+            For m = 0 To UBound(HTdata)
+                If HTdata(m).LogTime = Nothing Then
+                    Exit For
+                End If
+                If m <> 0 Then
+                    Drawed.DrawLine(Trace2New, CDbl(tempData3), CDbl(tempData4), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH2))
+                End If
+                tempData3 = CDbl(HTdata(m).LogTime)
+                tempData4 = CDbl(HTdata(m).CH2)
+            Next
             LabelCH2Value.Visible = True
             LabeltitleCH2.Visible = True
             LabelUnitCH2.Visible = True
@@ -153,30 +128,16 @@ Partial Public Class Main
         End If
 
         If 顯示CH3ToolStripMenuItem.Checked = True Then
-            If ComboBoxMeter.SelectedIndex = 8 Then
-                For m = 0 To UBound(HTdata)
-                    If HTdata(m).LogTime = Nothing Then
-                        Exit For
-                    End If
-                    If m <> 0 Then
-                        Drawed.DrawLine(Trace3New, CDbl(tempData3), CDbl(tempData4), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH3))
-                    End If
-                    tempData3 = CDbl(HTdata(m).LogTime)
-                    tempData4 = CDbl(HTdata(m).CH3)
-                Next
-
-            Else
-                For m = 0 To UBound(HTdata)
-                    If HTdata(m).LogTime = Nothing Then
-                        Exit For
-                    End If
-                    If m <> 0 Then
-                        Drawed.DrawLine(Trace3New, CDbl(tempData3), CDbl(tempData4), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH3))
-                    End If
-                    tempData3 = CDbl(HTdata(m).LogTime)
-                    tempData4 = CDbl(HTdata(m).CH3)
-                Next
-            End If
+            For m = 0 To UBound(HTdata)
+                If HTdata(m).LogTime = Nothing Then
+                    Exit For
+                End If
+                If m <> 0 Then
+                    Drawed.DrawLine(Trace3New, CDbl(tempData3), CDbl(tempData4), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH3))
+                End If
+                tempData3 = CDbl(HTdata(m).LogTime)
+                tempData4 = CDbl(HTdata(m).CH3)
+            Next
             LabelCH3Value.Visible = True
             LabeltitleCH3.Visible = True
             LabelUnitCH3.Visible = True
@@ -189,29 +150,16 @@ Partial Public Class Main
         End If
 
         If 顯示CH4ToolStripMenuItem.Checked = True Then
-            If ComboBoxMeter.SelectedIndex = 8 Then
-                For m = 0 To UBound(HTdata)
-                    If HTdata(m).LogTime = Nothing Then
-                        Exit For
-                    End If
-                    If m <> 0 Then
-                        Drawed.DrawLine(Trace4New, CDbl(tempData3), CDbl(tempData4), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH4))
-                    End If
-                    tempData3 = CDbl(HTdata(m).LogTime)
-                    tempData4 = CDbl(HTdata(m).CH4)
-                Next
-            Else
-                For m = 0 To UBound(HTdata)
-                    If HTdata(m).LogTime = Nothing Then
-                        Exit For
-                    End If
-                    If m <> 0 Then
-                        Drawed.DrawLine(Trace4New, CDbl(tempData3), CDbl(tempData4), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH4))
-                    End If
-                    tempData3 = CDbl(HTdata(m).LogTime)
-                    tempData4 = CDbl(HTdata(m).CH4)
-                Next
-            End If
+            For m = 0 To UBound(HTdata)
+                If HTdata(m).LogTime = Nothing Then
+                    Exit For
+                End If
+                If m <> 0 Then
+                    Drawed.DrawLine(Trace4New, CDbl(tempData3), CDbl(tempData4), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH4))
+                End If
+                tempData3 = CDbl(HTdata(m).LogTime)
+                tempData4 = CDbl(HTdata(m).CH4)
+            Next
             LabelCH4Value.Visible = True
             LabeltitleCH4.Visible = True
             LabelUnitCH4.Visible = True
@@ -225,29 +173,16 @@ Partial Public Class Main
 
         If 顯示CH5ToolStripMenuItem.Checked = True Then
 
-            If ComboBoxMeter.SelectedIndex = 8 Then
-                For m = 0 To UBound(HTdata)
-                    If HTdata(m).LogTime = Nothing Then
-                        Exit For
-                    End If
-                    If m <> 0 Then
-                        Drawed.DrawLine(Trace5New, CDbl(tempData5), CDbl(tempData6), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH5))
-                    End If
-                    tempData5 = CDbl(HTdata(m).LogTime)
-                    tempData6 = CDbl(HTdata(m).CH5)
-                Next
-            Else
-                For m = 0 To UBound(HTdata)
-                    If HTdata(m).LogTime = Nothing Then
-                        Exit For
-                    End If
-                    If m <> 0 Then
-                        Drawed.DrawLine(Trace5New, CDbl(tempData5), CDbl(tempData6), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH5))
-                    End If
-                    tempData5 = CDbl(HTdata(m).LogTime)
-                    tempData6 = CDbl(HTdata(m).CH5)
-                Next
-            End If
+            For m = 0 To UBound(HTdata)
+                If HTdata(m).LogTime = Nothing Then
+                    Exit For
+                End If
+                If m <> 0 Then
+                    Drawed.DrawLine(Trace5New, CDbl(tempData5), CDbl(tempData6), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH5))
+                End If
+                tempData5 = CDbl(HTdata(m).LogTime)
+                tempData6 = CDbl(HTdata(m).CH5)
+            Next
             LabelCH5Value.Visible = True
             LabelTitleCH5.Visible = True
             LabelUnitCH5.Visible = True
@@ -261,29 +196,16 @@ Partial Public Class Main
 
         If 顯示CH6ToolStripMenuItem.Checked = True Then
 
-            If ComboBoxMeter.SelectedIndex = 8 Then
-                For m = 0 To UBound(HTdata)
-                    If HTdata(m).LogTime = Nothing Then
-                        Exit For
-                    End If
-                    If m <> 0 Then
-                        Drawed.DrawLine(Trace6New, CDbl(tempData5), CDbl(tempData6), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH6))
-                    End If
-                    tempData5 = CDbl(HTdata(m).LogTime)
-                    tempData6 = CDbl(HTdata(m).CH6)
-                Next
-            Else
-                For m = 0 To UBound(HTdata)
-                    If HTdata(m).LogTime = Nothing Then
-                        Exit For
-                    End If
-                    If m <> 0 Then
-                        Drawed.DrawLine(Trace6New, CDbl(tempData5), CDbl(tempData6), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH6))
-                    End If
-                    tempData5 = CDbl(HTdata(m).LogTime)
-                    tempData6 = CDbl(HTdata(m).CH6)
-                Next
-            End If
+            For m = 0 To UBound(HTdata)
+                If HTdata(m).LogTime = Nothing Then
+                    Exit For
+                End If
+                If m <> 0 Then
+                    Drawed.DrawLine(Trace6New, CDbl(tempData5), CDbl(tempData6), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH6))
+                End If
+                tempData5 = CDbl(HTdata(m).LogTime)
+                tempData6 = CDbl(HTdata(m).CH6)
+            Next
             LabelCH6Value.Visible = True
             LabelTitleCH6.Visible = True
             LabelUnitCH6.Visible = True
