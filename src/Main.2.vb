@@ -7,7 +7,7 @@ Imports System.Drawing.Printing
 Partial Public Class Main
     Inherits System.Windows.Forms.Form
 
-    Private Sub ReadCSV(Optional ByVal StartNum As Integer = 0)
+    Private Sub ReadCSV()
         Dim Filename As String
         Dim sr As StreamReader
         Dim theline As String

@@ -71,7 +71,7 @@ Partial Public Class Main
         On Error Resume Next
         If ListBoxFilenames.Items.Count > 0 Then
             If ReadFileFlag Then DT.Rows.Clear()
-            ReadCSV(0)
+            ReadCSV()
             DrawTrace()
             Dim writeTitlefont As New Font("Arial", 14)
             ' The title is drawn after the trace. Its x position scales with DataNumber: 1000
@@ -247,7 +247,7 @@ Partial Public Class Main
                 DT.Rows.Clear()
 
 
-                ReadCSV(0)
+                ReadCSV()
                 DrawTrace()
             Else
                 TXTinitail()
