@@ -70,12 +70,13 @@ Public Class SettingsTests
         Dim culture = Threading.Thread.CurrentThread.CurrentCulture
         ' A culture that writes a comma before the fraction, where Val stops.
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Dim enter = Sub(box As Control) GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {New KeyPressEventArgs(ControlChars.Cr)})
         Try
             Answer(Sub(d)
                        Dim m = CType(d, THView.MeterSet)
                        m.txtLoCH1.Text = "0.5"
                        m.txtHiCH1.Text = "50"
-                       GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(m.txtHiCH1, {New KeyPressEventArgs(ControlChars.Cr)})
+                       enter(m.txtHiCH1)
                    End Sub)
             main.曲線顯示刻度設定ToolStripMenuItem.PerformClick()
             Assert.Equal(0.5, THView.My.MySettings.Default.CH1lo)
@@ -83,7 +84,7 @@ Public Class SettingsTests
             Assert.Equal(50.0, main.Drawed.CH1hi)
             Assert.True(Covered(main, Color.Red, 12 / 49.5 * 10000, 12 * 3600 + 60, 12 * 3600 + 3000) > 0.9)
             ' Opened again and confirmed as shown, the limits stay.
-            Answer(Sub(d) GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(CType(d, THView.MeterSet).txtHiCH1, {New KeyPressEventArgs(ControlChars.Cr)}))
+            Answer(Sub(d) enter(CType(d, THView.MeterSet).txtHiCH1))
             main.曲線顯示刻度設定ToolStripMenuItem.PerformClick()
             Assert.Equal(0.5, THView.My.MySettings.Default.CH1lo)
         Finally
