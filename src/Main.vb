@@ -54,27 +54,19 @@ Partial Public Class Main
     ''' channel value. It also shows or hides that channel's labels.
     ''' </summary>
     Private Sub DrawTrace()
-        Dim bckg As System.Drawing.Brush
-        Dim Trace1 As System.Drawing.Pen
-        Dim Trace2 As System.Drawing.Brush
-        bckg = Brushes.Orange
-        Trace2 = Brushes.DeepSkyBlue
-
-        Trace1 = New Pen(My.Settings.CH1顏色, My.Settings.CH1線條)
-        Dim Trace2New As Pen = New Pen(My.Settings.CH2顏色, My.Settings.CH2線條)
-        Dim Trace3New As Pen = New Pen(My.Settings.CH3顏色, My.Settings.CH3線條)
-        Dim Trace4New As Pen = New Pen(My.Settings.CH4顏色, My.Settings.CH4線條)
-        Dim Trace5New As Pen = New Pen(My.Settings.CH5顏色, My.Settings.CH5線條)
-        Dim Trace6New As Pen = New Pen(My.Settings.CH6顏色, My.Settings.CH6線條)
+        Dim PenCH1 As Pen = New Pen(My.Settings.CH1顏色, My.Settings.CH1線條)
+        Dim PenCH2 As Pen = New Pen(My.Settings.CH2顏色, My.Settings.CH2線條)
+        Dim PenCH3 As Pen = New Pen(My.Settings.CH3顏色, My.Settings.CH3線條)
+        Dim PenCH4 As Pen = New Pen(My.Settings.CH4顏色, My.Settings.CH4線條)
+        Dim PenCH5 As Pen = New Pen(My.Settings.CH5顏色, My.Settings.CH5線條)
+        Dim PenCH6 As Pen = New Pen(My.Settings.CH6顏色, My.Settings.CH6線條)
 
 
         Cursor.Current = Cursors.WaitCursor
         DrawInitail()
         GridDrawing()
-        Dim tempData3 As Double
-        Dim tempData4 As Double
-        Dim tempData5 As Double
-        Dim tempData6 As Double
+        Dim previousTime As Double
+        Dim previousValue As Double
 
         If 顯示CH1ToolStripMenuItem.Checked = True Then
             ' In mode 8 ReadCSV starts its window at SBdate and SBtime, as it starts a page at
@@ -88,10 +80,10 @@ Partial Public Class Main
                 ' The first record has no predecessor, so no segment is drawn for m = 0. That
                 ' record only seeds the previous-point values.
                 If m <> 0 Then
-                    Drawed.DrawLine(Trace1, CDbl(tempData3), CDbl(tempData4), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH1))
+                    Drawed.DrawLine(PenCH1, previousTime, previousValue, CDbl(HTdata(m).LogTime), HTdata(m).CH1)
                 End If
-                tempData3 = CDbl(HTdata(m).LogTime)
-                tempData4 = CDbl(HTdata(m).CH1)
+                previousTime = CDbl(HTdata(m).LogTime)
+                previousValue = HTdata(m).CH1
             Next
             LabelCH1Value.Visible = True
             LabeltitleCH1.Visible = True
@@ -111,10 +103,10 @@ Partial Public Class Main
                     Exit For
                 End If
                 If m <> 0 Then
-                    Drawed.DrawLine(Trace2New, CDbl(tempData3), CDbl(tempData4), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH2))
+                    Drawed.DrawLine(PenCH2, previousTime, previousValue, CDbl(HTdata(m).LogTime), HTdata(m).CH2)
                 End If
-                tempData3 = CDbl(HTdata(m).LogTime)
-                tempData4 = CDbl(HTdata(m).CH2)
+                previousTime = CDbl(HTdata(m).LogTime)
+                previousValue = HTdata(m).CH2
             Next
             LabelCH2Value.Visible = True
             LabeltitleCH2.Visible = True
@@ -133,10 +125,10 @@ Partial Public Class Main
                     Exit For
                 End If
                 If m <> 0 Then
-                    Drawed.DrawLine(Trace3New, CDbl(tempData3), CDbl(tempData4), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH3))
+                    Drawed.DrawLine(PenCH3, previousTime, previousValue, CDbl(HTdata(m).LogTime), HTdata(m).CH3)
                 End If
-                tempData3 = CDbl(HTdata(m).LogTime)
-                tempData4 = CDbl(HTdata(m).CH3)
+                previousTime = CDbl(HTdata(m).LogTime)
+                previousValue = HTdata(m).CH3
             Next
             LabelCH3Value.Visible = True
             LabeltitleCH3.Visible = True
@@ -155,10 +147,10 @@ Partial Public Class Main
                     Exit For
                 End If
                 If m <> 0 Then
-                    Drawed.DrawLine(Trace4New, CDbl(tempData3), CDbl(tempData4), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH4))
+                    Drawed.DrawLine(PenCH4, previousTime, previousValue, CDbl(HTdata(m).LogTime), HTdata(m).CH4)
                 End If
-                tempData3 = CDbl(HTdata(m).LogTime)
-                tempData4 = CDbl(HTdata(m).CH4)
+                previousTime = CDbl(HTdata(m).LogTime)
+                previousValue = HTdata(m).CH4
             Next
             LabelCH4Value.Visible = True
             LabeltitleCH4.Visible = True
@@ -178,10 +170,10 @@ Partial Public Class Main
                     Exit For
                 End If
                 If m <> 0 Then
-                    Drawed.DrawLine(Trace5New, CDbl(tempData5), CDbl(tempData6), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH5))
+                    Drawed.DrawLine(PenCH5, previousTime, previousValue, CDbl(HTdata(m).LogTime), HTdata(m).CH5)
                 End If
-                tempData5 = CDbl(HTdata(m).LogTime)
-                tempData6 = CDbl(HTdata(m).CH5)
+                previousTime = CDbl(HTdata(m).LogTime)
+                previousValue = HTdata(m).CH5
             Next
             LabelCH5Value.Visible = True
             LabelTitleCH5.Visible = True
@@ -201,10 +193,10 @@ Partial Public Class Main
                     Exit For
                 End If
                 If m <> 0 Then
-                    Drawed.DrawLine(Trace6New, CDbl(tempData5), CDbl(tempData6), CDbl(HTdata(m).LogTime), CDbl(HTdata(m).CH6))
+                    Drawed.DrawLine(PenCH6, previousTime, previousValue, CDbl(HTdata(m).LogTime), HTdata(m).CH6)
                 End If
-                tempData5 = CDbl(HTdata(m).LogTime)
-                tempData6 = CDbl(HTdata(m).CH6)
+                previousTime = CDbl(HTdata(m).LogTime)
+                previousValue = HTdata(m).CH6
             Next
             LabelCH6Value.Visible = True
             LabelTitleCH6.Visible = True
@@ -222,12 +214,12 @@ Partial Public Class Main
         ' grid pass in the redraw that runs after they all hold this pass's values.
         GridDrawing()
         Me.Refresh()
-        Trace1.Dispose()
-        Trace2New.Dispose()
-        Trace3New.Dispose()
-        Trace4New.Dispose()
-        Trace5New.Dispose()
-        Trace6New.Dispose()
+        PenCH1.Dispose()
+        PenCH2.Dispose()
+        PenCH3.Dispose()
+        PenCH4.Dispose()
+        PenCH5.Dispose()
+        PenCH6.Dispose()
 
         Cursor.Current = Cursors.Default
     End Sub
