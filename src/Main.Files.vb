@@ -1,6 +1,5 @@
 Imports System.IO
 Imports System.Threading
-Imports System.Data.OleDb
 Imports System.Drawing.Printing
 
 
@@ -12,8 +11,7 @@ Partial Public Class Main
         Dim sr As StreamReader
         Dim theline As String
         Dim splitData() As String
-        Dim x As Integer
-        Dim tmpDataTable As New DataTable
+        Dim fileCount As Integer
         Dim StartNumber, EndNumber, JumpData As Integer
         Dim Datehold As String = "01-01-01"
         Dim Timehold As String = "00:00:00"
@@ -29,13 +27,9 @@ Partial Public Class Main
         Dim CH5high As Double = My.Settings.CH5hi
         Dim CH6low As Double = My.Settings.CH6lo
         Dim CH6high As Double = My.Settings.CH6hi
-        x = ListBoxFilenames.Items.Count
-        LabelFilecount.Text = x.ToString
-        If x > 0 Then
-            tmpDataTable.Rows.Clear()
-            ' Both names now refer to the same table, so rows added to tmpDataTable also appear in
-            ' DT.
-            tmpDataTable = DT
+        fileCount = ListBoxFilenames.Items.Count
+        LabelFilecount.Text = fileCount.ToString
+        If fileCount > 0 Then
             ' The flag is cleared first, so page changes reuse DT and skip reloading. A load that
             ' fails sets it again, so the next call reads the files again.
             If ReadFileFlag = True Then
@@ -52,12 +46,12 @@ Partial Public Class Main
                     Cursor.Current = Cursors.WaitCursor '滑鼠指標變成等待
                     EndNumber = 0
 
-                    For y As Integer = 0 To x - 1
+                    For y As Integer = 0 To fileCount - 1
                         ' DoEvents keeps the window painting, but it also lets other UI events run
                         ' in the middle of loading.
                         Application.DoEvents()
                         Filename = ListBoxFilenames.Items(y)
-                        sr = New StreamReader(ListBoxFilenames.GetItemText(Filename))
+                        sr = New StreamReader(Filename)
 
                         If sr.Peek > 0 Then
                             MyTitle = sr.ReadLine
@@ -117,7 +111,7 @@ Partial Public Class Main
                             colunmCount = splitData.Length
                             Select Case colunmCount
                                 Case Is > 1
-                                    If tmpDataTable.Rows.Count > 0 Then '時間差異計算
+                                    If DT.Rows.Count > 0 Then '時間差異計算
                                         ' Files must run in date order. A row dated before the
                                         ' previous one aborts the whole load below.
                                         DateDev = DateDiff(DateInterval.Day, CDate(Datehold), CDate(splitData(0))) '跨日時間差異計算
@@ -168,7 +162,7 @@ Partial Public Class Main
 
                                     ' A row with more fields than DT has columns throws here and
                                     ' ends the load in the catch below.
-                                    tmpDataTable.Rows.Add(splitData) '增加資料列
+                                    DT.Rows.Add(splitData) '增加資料列
                                     Dim progressPercent As Double
                                     ' This assumes each file covers one day: 86400 * files /
                                     ' interval is the expected row count. For example, a 10 s
@@ -176,7 +170,7 @@ Partial Public Class Main
                                     ' 50%. On the first row EndNumber is still 0; the Double
                                     ' division gives Infinity, so the bar shows 0 instead of
                                     ' throwing.
-                                    progressPercent = tmpDataTable.Rows.Count / (86400 * x / EndNumber) * 100
+                                    progressPercent = DT.Rows.Count / (86400 * fileCount / EndNumber) * 100
                                     If progressPercent > 100 Then progressPercent = 100
                                     ' Under Mono each set repaints the status strip, which takes long, so the bar
                                     ' is set only when its value changes.
@@ -201,7 +195,7 @@ Partial Public Class Main
 
 
                 ToolStripProgressBar1.Visible = False
-                ToolStripStatusLabel1.Text = "完成，共" + tmpDataTable.Rows.Count.ToString + "筆資料"
+                ToolStripStatusLabel1.Text = "完成，共" + DT.Rows.Count.ToString + "筆資料"
                 LabelWait.Visible = False
             End If
 
@@ -241,7 +235,7 @@ Partial Public Class Main
             End If
 
             ' HTdata is sized for every row, so any page fits.
-            ReDim HTdata(0 To tmpDataTable.Rows.Count - 1)
+            ReDim HTdata(0 To DT.Rows.Count - 1)
 
 
 
@@ -251,7 +245,7 @@ Partial Public Class Main
             If ComboBoxMeter.SelectedIndex = 8 Then
                 ' The window starts at SBdate SBtime, counted as tmpTimeDev counts below, where
                 ' the first row is second 1.
-                StartNumber = DateDiff(DateInterval.Second, CDate(tmpDataTable.Rows(0)(0) & " " & tmpDataTable.Rows(0)(1)), CDate(SBdate & " " & SBtime)) + 1 '單次開始行數
+                StartNumber = DateDiff(DateInterval.Second, CDate(DT.Rows(0)(0) & " " & DT.Rows(0)(1)), CDate(SBdate & " " & SBtime)) + 1 '單次開始行數
                 EndNumber = StartNumber + DataNumber + 1 '單次結束行數
                 PageNumber = 1
             Else
@@ -266,26 +260,26 @@ Partial Public Class Main
             ' The loop below counts the first row as second 1, so the last row is at TimeDev + 1.
             Dim TimeDevRec As Integer = TimeDev + 1 '目前記錄後半段時間差異 (記@月檢視 後半段時間)
             Try
-                For y As Integer = 0 To tmpDataTable.Rows.Count - 1
+                For y As Integer = 0 To DT.Rows.Count - 1
                     If StartNumber >= tmpTimeDev Then
                         If y <> 0 Then '時間差異計算
-                            DateDev = DateDiff(DateInterval.Day, CDate(Datehold), CDate(tmpDataTable.Rows(y)(0))) '跨日時間差異計算
+                            DateDev = DateDiff(DateInterval.Day, CDate(Datehold), CDate(DT.Rows(y)(0))) '跨日時間差異計算
                             If DateDev > 0 Then
                                 If DateDiff(DateInterval.Second, CDate(Timehold), CDate("00:00:00")) = 0 Then
-                                    tmpTimeDev += DateDiff(DateInterval.Second, CDate(Timehold), CDate(tmpDataTable.Rows(y)(1)))
+                                    tmpTimeDev += DateDiff(DateInterval.Second, CDate(Timehold), CDate(DT.Rows(y)(1)))
                                 Else
-                                    tmpTimeDev += (DateDiff(DateInterval.Second, CDate(Timehold), CDate("23:59:59"))) + (DateDiff(DateInterval.Second, CDate("00:00:00"), CDate(tmpDataTable.Rows(y)(1))) + 1)
+                                    tmpTimeDev += (DateDiff(DateInterval.Second, CDate(Timehold), CDate("23:59:59"))) + (DateDiff(DateInterval.Second, CDate("00:00:00"), CDate(DT.Rows(y)(1))) + 1)
                                 End If
                             Else
-                                tmpTimeDev += DateDiff(DateInterval.Second, CDate(Timehold), CDate(tmpDataTable.Rows(y)(1))) '時間差異= 時間總和
+                                tmpTimeDev += DateDiff(DateInterval.Second, CDate(Timehold), CDate(DT.Rows(y)(1))) '時間差異= 時間總和
                             End If
                         Else
                             ' The first row is counted as second 1 here, while loading counted it
                             ' as 0.
                             tmpTimeDev = 1
                         End If
-                        Timehold = tmpDataTable.Rows(y)(1)
-                        Datehold = tmpDataTable.Rows(y)(0)
+                        Timehold = DT.Rows(y)(1)
+                        Datehold = DT.Rows(y)(0)
                         If ComboBoxMeter.SelectedIndex = 8 Then
                             ' In mode 8 the origin comes from the SBdate and SBtime kept from an
                             ' earlier call.
@@ -299,18 +293,18 @@ Partial Public Class Main
                             TimeOffset = CDate(Datehold + " " + Timehold)  '每日時間軸設定
                         End If
                     Else
-                        DateDev = DateDiff(DateInterval.Day, CDate(Datehold), CDate(tmpDataTable.Rows(y)(0))) '跨日時間差異計算
+                        DateDev = DateDiff(DateInterval.Day, CDate(Datehold), CDate(DT.Rows(y)(0))) '跨日時間差異計算
                         If DateDev > 0 Then
                             If DateDiff(DateInterval.Second, CDate(Timehold), CDate("00:00:00")) = 0 Then
-                                tmpTimeDev += DateDiff(DateInterval.Second, CDate(Timehold), CDate(tmpDataTable.Rows(y)(1)))
+                                tmpTimeDev += DateDiff(DateInterval.Second, CDate(Timehold), CDate(DT.Rows(y)(1)))
                             Else
-                                tmpTimeDev += (DateDiff(DateInterval.Second, CDate(Timehold), CDate("23:59:59"))) + (DateDiff(DateInterval.Second, CDate("00:00:00"), CDate(tmpDataTable.Rows(y)(1))) + 1)
+                                tmpTimeDev += (DateDiff(DateInterval.Second, CDate(Timehold), CDate("23:59:59"))) + (DateDiff(DateInterval.Second, CDate("00:00:00"), CDate(DT.Rows(y)(1))) + 1)
                             End If
                         Else
-                            tmpTimeDev += DateDiff(DateInterval.Second, CDate(Timehold), CDate(tmpDataTable.Rows(y)(1))) '時間差異= 時間總和
+                            tmpTimeDev += DateDiff(DateInterval.Second, CDate(Timehold), CDate(DT.Rows(y)(1))) '時間差異= 時間總和
                         End If
-                        Timehold = tmpDataTable.Rows(y)(1)
-                        Datehold = tmpDataTable.Rows(y)(0)
+                        Timehold = DT.Rows(y)(1)
+                        Datehold = DT.Rows(y)(0)
                         ' After the window start, SEdate and SEtime follow the last row read. This
                         ' is the end time of the page.
                         SEdate = Datehold
@@ -322,26 +316,26 @@ Partial Public Class Main
                         ' Values are scaled to hundredths of a percent of the configured range.
                         ' For example, low 0, high 50 and value 25 give 25 * 100 / 50 * 100 =
                         ' 5000. Val turns non-numeric text into 0.
-                        HTdata(JumpData).CH1 = (Val(tmpDataTable.Rows(y)(2)) - CH1low) * 100 / (CH1high - CH1low) * 100
+                        HTdata(JumpData).CH1 = (Val(DT.Rows(y)(2)) - CH1low) * 100 / (CH1high - CH1low) * 100
                         If 顯示CH2ToolStripMenuItem.Checked Then
-                            HTdata(JumpData).CH2 = (Val(tmpDataTable.Rows(y)(3)) - CH2low) * 100 / (CH2high - CH2low) * 100
+                            HTdata(JumpData).CH2 = (Val(DT.Rows(y)(3)) - CH2low) * 100 / (CH2high - CH2low) * 100
                         End If
                         If 顯示CH3ToolStripMenuItem.Checked Then
-                            HTdata(JumpData).CH3 = (Val(tmpDataTable.Rows(y)(4)) - CH3low) * 100 / (CH3high - CH3low) * 100
+                            HTdata(JumpData).CH3 = (Val(DT.Rows(y)(4)) - CH3low) * 100 / (CH3high - CH3low) * 100
                         End If
                         If 顯示CH4ToolStripMenuItem.Checked Then
-                            HTdata(JumpData).CH4 = (Val(tmpDataTable.Rows(y)(5)) - CH4low) * 100 / (CH4high - CH4low) * 100
+                            HTdata(JumpData).CH4 = (Val(DT.Rows(y)(5)) - CH4low) * 100 / (CH4high - CH4low) * 100
                         End If
                         If 顯示CH5ToolStripMenuItem.Checked Then
-                            HTdata(JumpData).CH5 = (Val(tmpDataTable.Rows(y)(6)) - CH5low) * 100 / (CH5high - CH5low) * 100
+                            HTdata(JumpData).CH5 = (Val(DT.Rows(y)(6)) - CH5low) * 100 / (CH5high - CH5low) * 100
                         End If
                         If 顯示CH6ToolStripMenuItem.Checked Then
-                            HTdata(JumpData).CH6 = (Val(tmpDataTable.Rows(y)(7)) - CH6low) * 100 / (CH6high - CH6low) * 100
+                            HTdata(JumpData).CH6 = (Val(DT.Rows(y)(7)) - CH6low) * 100 / (CH6high - CH6low) * 100
                         End If
 
                         ' LogTime is the number of seconds since the window start.
                         HTdata(JumpData).LogTime = tmpTimeDev - StartNumber
-                        HTdata(JumpData).LogData = tmpDataTable.Rows(y)(0)
+                        HTdata(JumpData).LogData = DT.Rows(y)(0)
                         ' The loop stops once the running total reaches the total found while
                         ' loading.
                         If TimeDevRec = tmpTimeDev Then Exit For
@@ -352,7 +346,6 @@ Partial Public Class Main
                         If JumpData > DataNumber Then Exit For
                     End If
                 Next
-                DT = tmpDataTable
                 DataGridView1.DataSource = DT
 
                 Cursor.Current = Cursors.Default '滑鼠指標變成預設
