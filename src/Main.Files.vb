@@ -377,7 +377,6 @@ Partial Public Class Main
         Dim Tfont As New Font("Arial", 9)
         ' The title wraps inside a 240 x 480 box at the top left.
         Dim Ttext As RectangleF = New RectangleF(0, 10, 240, 480)
-        Dim original As String
 
         e.Graphics.DrawString(My.Settings.檔名標題, Tfont, _
         Brushes.Black, Ttext)
@@ -386,8 +385,7 @@ Partial Public Class Main
             texthight += 40
             Dim MFont As New Font("Arial", 12)
             Dim CH1Rectangl As RectangleF = New RectangleF(10, texthight, 120, 20)
-            original = LabeltitleCH1.Text
-            e.Graphics.DrawString(original, MFont, _
+            e.Graphics.DrawString(LabeltitleCH1.Text, MFont, _
             Brushes.Black, CH1Rectangl)
             e.Graphics.DrawLine(PenCH1, 100, texthight + 10, 150, texthight + 10)
         End If
@@ -395,8 +393,7 @@ Partial Public Class Main
             texthight += 40
             Dim MFont As New Font("Arial", 12)
             Dim CH2Rectangl As RectangleF = New RectangleF(10, texthight, 120, 20)
-            original = LabeltitleCH2.Text
-            e.Graphics.DrawString(original, MFont, _
+            e.Graphics.DrawString(LabeltitleCH2.Text, MFont, _
             Brushes.Black, CH2Rectangl)
             e.Graphics.DrawLine(PenCH2, 100, texthight + 10, 150, texthight + 10)
         End If
@@ -404,8 +401,7 @@ Partial Public Class Main
             texthight += 40
             Dim MFont As New Font("Arial", 12)
             Dim CH3Rectangl As RectangleF = New RectangleF(10, texthight, 120, 20)
-            original = LabeltitleCH3.Text
-            e.Graphics.DrawString(original, MFont, _
+            e.Graphics.DrawString(LabeltitleCH3.Text, MFont, _
             Brushes.Black, CH3Rectangl)
             e.Graphics.DrawLine(PenCH3, 100, texthight + 10, 150, texthight + 10)
         End If
@@ -413,8 +409,7 @@ Partial Public Class Main
             texthight += 40
             Dim MFont As New Font("Arial", 12)
             Dim CH4Rectangl As RectangleF = New RectangleF(10, texthight, 120, 20)
-            original = LabeltitleCH4.Text
-            e.Graphics.DrawString(original, MFont, _
+            e.Graphics.DrawString(LabeltitleCH4.Text, MFont, _
             Brushes.Black, CH4Rectangl)
             e.Graphics.DrawLine(PenCH4, 100, texthight + 10, 150, texthight + 10)
         End If
@@ -422,8 +417,7 @@ Partial Public Class Main
             texthight += 40
             Dim MFont As New Font("Arial", 12)
             Dim CH5Rectangl As RectangleF = New RectangleF(10, texthight, 120, 20)
-            original = LabelTitleCH5.Text
-            e.Graphics.DrawString(original, MFont, _
+            e.Graphics.DrawString(LabelTitleCH5.Text, MFont, _
             Brushes.Black, CH5Rectangl)
             e.Graphics.DrawLine(PenCH5, 100, texthight + 10, 150, texthight + 10)
         End If
@@ -431,8 +425,7 @@ Partial Public Class Main
             texthight += 40
             Dim MFont As New Font("Arial", 12)
             Dim CH6Rectangl As RectangleF = New RectangleF(10, texthight, 120, 20)
-            original = LabelTitleCH6.Text
-            e.Graphics.DrawString(original, MFont, _
+            e.Graphics.DrawString(LabelTitleCH6.Text, MFont, _
             Brushes.Black, CH6Rectangl)
             e.Graphics.DrawLine(PenCH6, 100, texthight + 10, 150, texthight + 10)
         End If
