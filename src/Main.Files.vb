@@ -12,7 +12,7 @@ Partial Public Class Main
         Dim theline As String
         Dim splitData() As String
         Dim fileCount As Integer
-        Dim StartNumber, EndNumber, JumpData As Integer
+        Dim StartNumber, EndNumber, PointIndex As Integer
         Dim Datehold As String = "01-01-01"
         Dim Timehold As String = "00:00:00"
         Dim CH1low As Double = My.Settings.CH1lo
@@ -240,7 +240,7 @@ Partial Public Class Main
 
 
 
-            JumpData = 0
+            PointIndex = 0
             Dim tmpTimeDev As Integer = 0
             If ComboBoxMeter.SelectedIndex = 8 Then
                 ' The window starts at SBdate SBtime, counted as tmpTimeDev counts below, where
@@ -316,34 +316,34 @@ Partial Public Class Main
                         ' Values are scaled to hundredths of a percent of the configured range.
                         ' For example, low 0, high 50 and value 25 give 25 * 100 / 50 * 100 =
                         ' 5000. Val turns non-numeric text into 0.
-                        HTdata(JumpData).CH1 = (Val(DT.Rows(y)(2)) - CH1low) * 100 / (CH1high - CH1low) * 100
+                        HTdata(PointIndex).CH1 = (Val(DT.Rows(y)(2)) - CH1low) * 100 / (CH1high - CH1low) * 100
                         If 顯示CH2ToolStripMenuItem.Checked Then
-                            HTdata(JumpData).CH2 = (Val(DT.Rows(y)(3)) - CH2low) * 100 / (CH2high - CH2low) * 100
+                            HTdata(PointIndex).CH2 = (Val(DT.Rows(y)(3)) - CH2low) * 100 / (CH2high - CH2low) * 100
                         End If
                         If 顯示CH3ToolStripMenuItem.Checked Then
-                            HTdata(JumpData).CH3 = (Val(DT.Rows(y)(4)) - CH3low) * 100 / (CH3high - CH3low) * 100
+                            HTdata(PointIndex).CH3 = (Val(DT.Rows(y)(4)) - CH3low) * 100 / (CH3high - CH3low) * 100
                         End If
                         If 顯示CH4ToolStripMenuItem.Checked Then
-                            HTdata(JumpData).CH4 = (Val(DT.Rows(y)(5)) - CH4low) * 100 / (CH4high - CH4low) * 100
+                            HTdata(PointIndex).CH4 = (Val(DT.Rows(y)(5)) - CH4low) * 100 / (CH4high - CH4low) * 100
                         End If
                         If 顯示CH5ToolStripMenuItem.Checked Then
-                            HTdata(JumpData).CH5 = (Val(DT.Rows(y)(6)) - CH5low) * 100 / (CH5high - CH5low) * 100
+                            HTdata(PointIndex).CH5 = (Val(DT.Rows(y)(6)) - CH5low) * 100 / (CH5high - CH5low) * 100
                         End If
                         If 顯示CH6ToolStripMenuItem.Checked Then
-                            HTdata(JumpData).CH6 = (Val(DT.Rows(y)(7)) - CH6low) * 100 / (CH6high - CH6low) * 100
+                            HTdata(PointIndex).CH6 = (Val(DT.Rows(y)(7)) - CH6low) * 100 / (CH6high - CH6low) * 100
                         End If
 
                         ' LogTime is the number of seconds since the window start.
-                        HTdata(JumpData).LogTime = tmpTimeDev - StartNumber
-                        HTdata(JumpData).LogData = DT.Rows(y)(0)
+                        HTdata(PointIndex).LogTime = tmpTimeDev - StartNumber
+                        HTdata(PointIndex).LogDate = DT.Rows(y)(0)
                         ' The loop stops once the running total reaches the total found while
                         ' loading.
                         If TimeDevRec = tmpTimeDev Then Exit For
-                        JumpData += 1
+                        PointIndex += 1
                         ' This compares the point count with a span in seconds. The two match only
                         ' when the sampling rate is 1 per second, where a span of DataNumber seconds
                         ' holds DataNumber + 1 points.
-                        If JumpData > DataNumber Then Exit For
+                        If PointIndex > DataNumber Then Exit For
                     End If
                 Next
                 DataGridView1.DataSource = DT

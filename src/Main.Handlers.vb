@@ -2,8 +2,8 @@ Partial Public Class Main
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Set once files come in through the open dialog, and gates the reload on tab switch. The
-    ''' shown code never resets it.
+    ''' Set when the linked files change, so the next ReadCSV reads them again; ReadCSV clears it,
+    ''' so page changes reuse DT.
     ''' </summary>
     Private ReadFileFlag As Boolean
 
