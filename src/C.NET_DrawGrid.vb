@@ -616,7 +616,7 @@ Public Class DrawGrid
         Dim MySolidBrush As New SolidBrush(iStringColor)  '定義字型的顏色
         Dim MyFont As New Font("Arial", 10)
         Dim MySize As Size
-        Dim XMeterLabel_RightMost, YMeterLabel_CH1, XMeterLabel_CurrentY As Double
+        Dim XMeterLabel_RightMost, YMeterLabel_Bottom, YMeterLabel_Top As Double
 
 
         '建立資料-------------
@@ -799,22 +799,22 @@ Public Class DrawGrid
                         S = Format((CH1hi - CH1lo) / (Grid_Y_Stop - Grid_Y_Start) * (X - Grid_Y_Start) + CH1lo, FormatStyle_Y)
                         If FirstLoop = False Then
                             ' The position is captured only at the first (bottom) tick, while
-                            ' XMeterLabel_CurrentY is updated on every tick. The vertical rule
+                            ' YMeterLabel_Top is updated on every tick. The vertical rule
                             ' drawn after the loop therefore runs from the bottom label to the top
                             ' label.
                             XMeterLabel = Grid_X_Start - PixToCW(MySize.Width * 0.9)
                             XMeterLabel_RightMost = Grid_X_Start - PixToCW(MySize.Width * 1)
-                            YMeterLabel_CH1 = -PixToCH(MySize.Height) / 2 + X
+                            YMeterLabel_Bottom = -PixToCH(MySize.Height) / 2 + X
                             FirstLoop = True '設為True後就不會再運作
                         End If
                         ' PixToCH returns a negative value, so subtracting half of it moves the
                         ' text's top-left corner up by half the text height. This centres the
                         ' label vertically on its grid line.
                         YMeterLabel = -PixToCH(MySize.Height) / 2 + X
-                        XMeterLabel_CurrentY = -PixToCH(MySize.Height * 0.1) / 2 + X
+                        YMeterLabel_Top = -PixToCH(MySize.Height * 0.1) / 2 + X
                         DrawString(S, MyFont, MySolidBrush, XMeterLabel, YMeterLabel)
                     Next X
-                    DrawLine(Mypen, XMeterLabel_RightMost, YMeterLabel_CH1, XMeterLabel_RightMost, XMeterLabel_CurrentY)
+                    DrawLine(Mypen, XMeterLabel_RightMost, YMeterLabel_Bottom, XMeterLabel_RightMost, YMeterLabel_Top)
                 End If
                 'Y軸 數值 放在最左方------------------------------Y軸 數值 放在最左方-----
 
@@ -827,14 +827,14 @@ Public Class DrawGrid
                         If FirstLoop = False Then
                             XMeterLabel = Grid_X_Start - PixToCW(MySize.Width * 1.8)
                             XMeterLabel_RightMost = Grid_X_Start - PixToCW(MySize.Width * 1.9)
-                            YMeterLabel_CH1 = -PixToCH(MySize.Height) / 2 + X
+                            YMeterLabel_Bottom = -PixToCH(MySize.Height) / 2 + X
                             FirstLoop = True '設為True後就不會再運作
                         End If
                         YMeterLabel = -PixToCH(MySize.Height) / 2 + X
-                        XMeterLabel_CurrentY = -PixToCH(MySize.Height * 0.1) / 2 + X
+                        YMeterLabel_Top = -PixToCH(MySize.Height * 0.1) / 2 + X
                         DrawString(S, MyFont, MySolidBrush, XMeterLabel, YMeterLabel)
                     Next X
-                    DrawLine(Mypen, XMeterLabel_RightMost, YMeterLabel_CH1, XMeterLabel_RightMost, XMeterLabel_CurrentY)
+                    DrawLine(Mypen, XMeterLabel_RightMost, YMeterLabel_Bottom, XMeterLabel_RightMost, YMeterLabel_Top)
                 End If
                 '-----------------------------------------------------------------------------------------------------
 
@@ -847,14 +847,14 @@ Public Class DrawGrid
                         If FirstLoop = False Then
                             XMeterLabel = Grid_X_Start - PixToCW(MySize.Width * 2.7)
                             XMeterLabel_RightMost = Grid_X_Start - PixToCW(MySize.Width * 2.8)
-                            YMeterLabel_CH1 = -PixToCH(MySize.Height) / 2 + X
+                            YMeterLabel_Bottom = -PixToCH(MySize.Height) / 2 + X
                             FirstLoop = True '設為True後就不會再運作
                         End If
                         YMeterLabel = -PixToCH(MySize.Height) / 2 + X
-                        XMeterLabel_CurrentY = -PixToCH(MySize.Height * 0.1) / 2 + X
+                        YMeterLabel_Top = -PixToCH(MySize.Height * 0.1) / 2 + X
                         DrawString(S, MyFont, MySolidBrush, XMeterLabel, YMeterLabel)
                     Next X
-                    DrawLine(Mypen, XMeterLabel_RightMost, YMeterLabel_CH1, XMeterLabel_RightMost, XMeterLabel_CurrentY)
+                    DrawLine(Mypen, XMeterLabel_RightMost, YMeterLabel_Bottom, XMeterLabel_RightMost, YMeterLabel_Top)
                 End If
                 '-----------------------------------------------------------------------------------------------------
 
@@ -867,14 +867,14 @@ Public Class DrawGrid
                         If FirstLoop = False Then
                             XMeterLabel = Grid_X_Start - PixToCW(MySize.Width * 3.6)
                             XMeterLabel_RightMost = Grid_X_Start - PixToCW(MySize.Width * 3.7)
-                            YMeterLabel_CH1 = -PixToCH(MySize.Height) / 2 + X
+                            YMeterLabel_Bottom = -PixToCH(MySize.Height) / 2 + X
                             FirstLoop = True '設為True後就不會再運作
                         End If
                         YMeterLabel = -PixToCH(MySize.Height) / 2 + X
-                        XMeterLabel_CurrentY = -PixToCH(MySize.Height * 0.1) / 2 + X
+                        YMeterLabel_Top = -PixToCH(MySize.Height * 0.1) / 2 + X
                         DrawString(S, MyFont, MySolidBrush, XMeterLabel, YMeterLabel)
                     Next X
-                    DrawLine(Mypen, XMeterLabel_RightMost, YMeterLabel_CH1, XMeterLabel_RightMost, XMeterLabel_CurrentY)
+                    DrawLine(Mypen, XMeterLabel_RightMost, YMeterLabel_Bottom, XMeterLabel_RightMost, YMeterLabel_Top)
                 End If
                 '-----------------------------------------------------------------------------------------------------
 
@@ -887,14 +887,14 @@ Public Class DrawGrid
                         If FirstLoop = False Then
                             XMeterLabel = Grid_X_Start - PixToCW(MySize.Width * 4.5)
                             XMeterLabel_RightMost = Grid_X_Start - PixToCW(MySize.Width * 4.6)
-                            YMeterLabel_CH1 = -PixToCH(MySize.Height) / 2 + X
+                            YMeterLabel_Bottom = -PixToCH(MySize.Height) / 2 + X
                             FirstLoop = True '設為True後就不會再運作
                         End If
                         YMeterLabel = -PixToCH(MySize.Height) / 2 + X
-                        XMeterLabel_CurrentY = -PixToCH(MySize.Height * 0.1) / 2 + X
+                        YMeterLabel_Top = -PixToCH(MySize.Height * 0.1) / 2 + X
                         DrawString(S, MyFont, MySolidBrush, XMeterLabel, YMeterLabel)
                     Next X
-                    DrawLine(Mypen, XMeterLabel_RightMost, YMeterLabel_CH1, XMeterLabel_RightMost, XMeterLabel_CurrentY)
+                    DrawLine(Mypen, XMeterLabel_RightMost, YMeterLabel_Bottom, XMeterLabel_RightMost, YMeterLabel_Top)
                 End If
                 '-----------------------------------------------------------------------------------------------------
 
@@ -907,14 +907,14 @@ Public Class DrawGrid
                         If FirstLoop = False Then
                             XMeterLabel = Grid_X_Start - PixToCW(MySize.Width * 5.4)
                             XMeterLabel_RightMost = Grid_X_Start - PixToCW(MySize.Width * 5.5)
-                            YMeterLabel_CH1 = -PixToCH(MySize.Height) / 2 + X
+                            YMeterLabel_Bottom = -PixToCH(MySize.Height) / 2 + X
                             FirstLoop = True '設為True後就不會再運作
                         End If
                         YMeterLabel = -PixToCH(MySize.Height) / 2 + X
-                        XMeterLabel_CurrentY = -PixToCH(MySize.Height * 0.1) / 2 + X
+                        YMeterLabel_Top = -PixToCH(MySize.Height * 0.1) / 2 + X
                         DrawString(S, MyFont, MySolidBrush, XMeterLabel, YMeterLabel)
                     Next X
-                    DrawLine(Mypen, XMeterLabel_RightMost, YMeterLabel_CH1, XMeterLabel_RightMost, XMeterLabel_CurrentY)
+                    DrawLine(Mypen, XMeterLabel_RightMost, YMeterLabel_Bottom, XMeterLabel_RightMost, YMeterLabel_Top)
                 End If
                 '-----------------------------------------------------------------------------------------------------
 
