@@ -65,26 +65,9 @@ Partial Public Class Main
         Cursor.Current = Cursors.WaitCursor
         DrawInitail()
         GridDrawing()
-        Dim previousTime As Double
-        Dim previousValue As Double
 
         If 顯示CH1ToolStripMenuItem.Checked = True Then
-            ' In mode 8 ReadCSV starts its window at SBdate and SBtime, as it starts a page at
-            ' its first second in the other modes; either way HTdata holds the window's records
-            ' from index 0, so every mode draws them alike.
-            For m = 0 To UBound(HTdata)
-                ' In VB an empty string also compares equal to Nothing, so the curve stops at
-                ' the first record whose time is empty or missing: the records after the
-                ' window's last are empty.
-                If HTdata(m).LogTime = Nothing Then Exit For
-                ' The first record has no predecessor, so no segment is drawn for m = 0. That
-                ' record only seeds the previous-point values.
-                If m <> 0 Then
-                    Drawed.DrawLine(PenCH1, previousTime, previousValue, CDbl(HTdata(m).LogTime), HTdata(m).CH1)
-                End If
-                previousTime = CDbl(HTdata(m).LogTime)
-                previousValue = HTdata(m).CH1
-            Next
+            DrawCurve(PenCH1, Function(r) r.CH1)
             LabelCH1Value.Visible = True
             LabeltitleCH1.Visible = True
             LabelUnitCH1.Visible = True
@@ -98,16 +81,7 @@ Partial Public Class Main
         End If
 
         If 顯示CH2ToolStripMenuItem.Checked = True Then
-            For m = 0 To UBound(HTdata)
-                If HTdata(m).LogTime = Nothing Then
-                    Exit For
-                End If
-                If m <> 0 Then
-                    Drawed.DrawLine(PenCH2, previousTime, previousValue, CDbl(HTdata(m).LogTime), HTdata(m).CH2)
-                End If
-                previousTime = CDbl(HTdata(m).LogTime)
-                previousValue = HTdata(m).CH2
-            Next
+            DrawCurve(PenCH2, Function(r) r.CH2)
             LabelCH2Value.Visible = True
             LabeltitleCH2.Visible = True
             LabelUnitCH2.Visible = True
@@ -120,16 +94,7 @@ Partial Public Class Main
         End If
 
         If 顯示CH3ToolStripMenuItem.Checked = True Then
-            For m = 0 To UBound(HTdata)
-                If HTdata(m).LogTime = Nothing Then
-                    Exit For
-                End If
-                If m <> 0 Then
-                    Drawed.DrawLine(PenCH3, previousTime, previousValue, CDbl(HTdata(m).LogTime), HTdata(m).CH3)
-                End If
-                previousTime = CDbl(HTdata(m).LogTime)
-                previousValue = HTdata(m).CH3
-            Next
+            DrawCurve(PenCH3, Function(r) r.CH3)
             LabelCH3Value.Visible = True
             LabeltitleCH3.Visible = True
             LabelUnitCH3.Visible = True
@@ -142,16 +107,7 @@ Partial Public Class Main
         End If
 
         If 顯示CH4ToolStripMenuItem.Checked = True Then
-            For m = 0 To UBound(HTdata)
-                If HTdata(m).LogTime = Nothing Then
-                    Exit For
-                End If
-                If m <> 0 Then
-                    Drawed.DrawLine(PenCH4, previousTime, previousValue, CDbl(HTdata(m).LogTime), HTdata(m).CH4)
-                End If
-                previousTime = CDbl(HTdata(m).LogTime)
-                previousValue = HTdata(m).CH4
-            Next
+            DrawCurve(PenCH4, Function(r) r.CH4)
             LabelCH4Value.Visible = True
             LabeltitleCH4.Visible = True
             LabelUnitCH4.Visible = True
@@ -164,17 +120,7 @@ Partial Public Class Main
         End If
 
         If 顯示CH5ToolStripMenuItem.Checked = True Then
-
-            For m = 0 To UBound(HTdata)
-                If HTdata(m).LogTime = Nothing Then
-                    Exit For
-                End If
-                If m <> 0 Then
-                    Drawed.DrawLine(PenCH5, previousTime, previousValue, CDbl(HTdata(m).LogTime), HTdata(m).CH5)
-                End If
-                previousTime = CDbl(HTdata(m).LogTime)
-                previousValue = HTdata(m).CH5
-            Next
+            DrawCurve(PenCH5, Function(r) r.CH5)
             LabelCH5Value.Visible = True
             LabelTitleCH5.Visible = True
             LabelUnitCH5.Visible = True
@@ -187,17 +133,7 @@ Partial Public Class Main
         End If
 
         If 顯示CH6ToolStripMenuItem.Checked = True Then
-
-            For m = 0 To UBound(HTdata)
-                If HTdata(m).LogTime = Nothing Then
-                    Exit For
-                End If
-                If m <> 0 Then
-                    Drawed.DrawLine(PenCH6, previousTime, previousValue, CDbl(HTdata(m).LogTime), HTdata(m).CH6)
-                End If
-                previousTime = CDbl(HTdata(m).LogTime)
-                previousValue = HTdata(m).CH6
-            Next
+            DrawCurve(PenCH6, Function(r) r.CH6)
             LabelCH6Value.Visible = True
             LabelTitleCH6.Visible = True
             LabelUnitCH6.Visible = True
@@ -224,6 +160,31 @@ Partial Public Class Main
         Cursor.Current = Cursors.Default
     End Sub
 
+
+    ''' <summary>
+    ''' Draws one channel of HTdata as line segments between consecutive records, with X from
+    ''' LogTime and Y from the channel that value picks from each record.
+    ''' </summary>
+    Private Sub DrawCurve(ByVal pen As Pen, ByVal value As Func(Of DataValueSet, Double))
+        Dim previousTime As Double
+        Dim previousValue As Double
+        ' In mode 8 ReadCSV starts its window at SBdate and SBtime, as it starts a page at
+        ' its first second in the other modes; either way HTdata holds the window's records
+        ' from index 0, so every mode draws them alike.
+        For m = 0 To UBound(HTdata)
+            ' In VB an empty string also compares equal to Nothing, so the curve stops at
+            ' the first record whose time is empty or missing: the records after the
+            ' window's last are empty.
+            If HTdata(m).LogTime = Nothing Then Exit For
+            ' The first record has no predecessor, so no segment is drawn for m = 0. That
+            ' record only seeds the previous-point values.
+            If m <> 0 Then
+                Drawed.DrawLine(pen, previousTime, previousValue, CDbl(HTdata(m).LogTime), value(HTdata(m)))
+            End If
+            previousTime = CDbl(HTdata(m).LogTime)
+            previousValue = value(HTdata(m))
+        Next
+    End Sub
 
     ''' <summary>
     ''' Sets up what the code reads before any file is loaded and shows the empty grid.
