@@ -5,7 +5,7 @@ Public Class SettingsTests
         Dim main = OpenTwoDays()
         Answer(Sub(d)
                    Dim t = CType(d, THView.CustumizeTitle)
-                   Dim leave = Sub(c As Control) GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+                   Dim leave = Sub(c As Control) Raise(c, "OnLeave", EventArgs.Empty)
                    ' Typed key by key, "TSV2" passes through CH2's "TSV" on the way.
                    t.TXTtitleCH3.Text = "TSV"
                    t.TXTtitleCH3.Text &= "2"
@@ -70,7 +70,7 @@ Public Class SettingsTests
         Dim culture = Threading.Thread.CurrentThread.CurrentCulture
         ' A culture that writes a comma before the fraction, where Val stops.
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
-        Dim enter = Sub(box As Control) GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {New KeyPressEventArgs(ControlChars.Cr)})
+        Dim enter = Sub(box As Control) Raise(box, "OnKeyPress", New KeyPressEventArgs(ControlChars.Cr))
         Try
             Answer(Sub(d)
                        Dim m = CType(d, THView.MeterSet)

@@ -5,7 +5,7 @@ Public Class TrackingTests
     ''' </summary>
     Private Sub MoveTo(main As THView.Main, x As Double)
         Dim d = main.Drawed
-        GetType(Control).GetMethod("OnMouseMove", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.PictureBoxCover, {New MouseEventArgs(MouseButtons.None, 0, d.CXtoPix(x), d.CYtoPix(5000), 0)})
+        Raise(main.PictureBoxCover, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, d.CXtoPix(x), d.CYtoPix(5000), 0))
     End Sub
 
     <Fact>

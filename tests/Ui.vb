@@ -96,7 +96,14 @@ Friend Module Ui
     ''' Clicks a control that has no button of its own, such as a colour box.
     ''' </summary>
     Sub Click(c As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+        Raise(c, "OnClick", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>
+    ''' Raises a control's event as the user's input would, through its On method, such as OnLeave.
+    ''' </summary>
+    Sub Raise(c As Control, onMethod As String, e As EventArgs)
+        GetType(Control).GetMethod(onMethod, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {e})
     End Sub
 
     Function Find(Of T As Control)(parent As Control, match As Func(Of T, Boolean)) As T
